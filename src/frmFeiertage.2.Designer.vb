@@ -1,0 +1,61 @@
+Partial Class frmFeiertage
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents YearTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblsDatei As System.Windows.Forms.Label
+    Friend WithEvents Label267 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents cbLand As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents HolidayCountLabel As System.Windows.Forms.Label
+    Friend WithEvents btStore As System.Windows.Forms.Button
+    Friend WithEvents btNext As System.Windows.Forms.Button
+    Friend WithEvents btBack As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents NoteBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents NoteBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents HolidayBox18 As System.Windows.Forms.TextBox
+
+End Class

@@ -1,0 +1,1276 @@
+Partial Class frmFeiertage
+    Inherits System.Windows.Forms.Form
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmFeiertage))
+        Me.YearTextBox = New System.Windows.Forms.TextBox()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.lblsDatei = New System.Windows.Forms.Label()
+        Me.Label267 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.cbLand = New System.Windows.Forms.ComboBox()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.HolidayCountLabel = New System.Windows.Forms.Label()
+        Me.btStore = New System.Windows.Forms.Button()
+        Me.btNext = New System.Windows.Forms.Button()
+        Me.btBack = New System.Windows.Forms.Button()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
+        Me.NoteBox31 = New System.Windows.Forms.TextBox()
+        Me.DateBox31 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox31 = New System.Windows.Forms.TextBox()
+        Me.NoteBox30 = New System.Windows.Forms.TextBox()
+        Me.DateBox30 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox30 = New System.Windows.Forms.TextBox()
+        Me.NoteBox29 = New System.Windows.Forms.TextBox()
+        Me.DateBox29 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox29 = New System.Windows.Forms.TextBox()
+        Me.NoteBox28 = New System.Windows.Forms.TextBox()
+        Me.DateBox28 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox28 = New System.Windows.Forms.TextBox()
+        Me.NoteBox27 = New System.Windows.Forms.TextBox()
+        Me.DateBox27 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox27 = New System.Windows.Forms.TextBox()
+        Me.NoteBox26 = New System.Windows.Forms.TextBox()
+        Me.DateBox26 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox26 = New System.Windows.Forms.TextBox()
+        Me.NoteBox25 = New System.Windows.Forms.TextBox()
+        Me.DateBox25 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox25 = New System.Windows.Forms.TextBox()
+        Me.NoteBox24 = New System.Windows.Forms.TextBox()
+        Me.DateBox24 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox24 = New System.Windows.Forms.TextBox()
+        Me.NoteBox23 = New System.Windows.Forms.TextBox()
+        Me.DateBox23 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox23 = New System.Windows.Forms.TextBox()
+        Me.NoteBox22 = New System.Windows.Forms.TextBox()
+        Me.DateBox22 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox22 = New System.Windows.Forms.TextBox()
+        Me.NoteBox21 = New System.Windows.Forms.TextBox()
+        Me.DateBox21 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox21 = New System.Windows.Forms.TextBox()
+        Me.NoteBox20 = New System.Windows.Forms.TextBox()
+        Me.DateBox20 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox20 = New System.Windows.Forms.TextBox()
+        Me.NoteBox19 = New System.Windows.Forms.TextBox()
+        Me.DateBox19 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox19 = New System.Windows.Forms.TextBox()
+        Me.NoteBox18 = New System.Windows.Forms.TextBox()
+        Me.DateBox18 = New System.Windows.Forms.TextBox()
+        Me.HolidayBox18 = New System.Windows.Forms.TextBox()
+        Me.lblA17 = New System.Windows.Forms.TextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lblD17 = New System.Windows.Forms.TextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.lblF17 = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.lblA16 = New System.Windows.Forms.TextBox()
+        Me.lblD16 = New System.Windows.Forms.TextBox()
+        Me.lblF16 = New System.Windows.Forms.TextBox()
+        Me.lblA15 = New System.Windows.Forms.TextBox()
+        Me.lblD15 = New System.Windows.Forms.TextBox()
+        Me.lblF15 = New System.Windows.Forms.TextBox()
+        Me.lblA14 = New System.Windows.Forms.TextBox()
+        Me.lblD14 = New System.Windows.Forms.TextBox()
+        Me.lblF14 = New System.Windows.Forms.TextBox()
+        Me.lblA13 = New System.Windows.Forms.TextBox()
+        Me.lblD13 = New System.Windows.Forms.TextBox()
+        Me.lblF13 = New System.Windows.Forms.TextBox()
+        Me.lblA12 = New System.Windows.Forms.TextBox()
+        Me.lblD12 = New System.Windows.Forms.TextBox()
+        Me.lblF12 = New System.Windows.Forms.TextBox()
+        Me.lblA11 = New System.Windows.Forms.TextBox()
+        Me.lblD11 = New System.Windows.Forms.TextBox()
+        Me.lblF11 = New System.Windows.Forms.TextBox()
+        Me.lblA10 = New System.Windows.Forms.TextBox()
+        Me.lblD10 = New System.Windows.Forms.TextBox()
+        Me.lblF10 = New System.Windows.Forms.TextBox()
+        Me.lblA9 = New System.Windows.Forms.TextBox()
+        Me.lblD9 = New System.Windows.Forms.TextBox()
+        Me.lblF9 = New System.Windows.Forms.TextBox()
+        Me.lblA8 = New System.Windows.Forms.TextBox()
+        Me.lblD8 = New System.Windows.Forms.TextBox()
+        Me.lblF8 = New System.Windows.Forms.TextBox()
+        Me.lblA7 = New System.Windows.Forms.TextBox()
+        Me.lblD7 = New System.Windows.Forms.TextBox()
+        Me.lblF7 = New System.Windows.Forms.TextBox()
+        Me.lblA6 = New System.Windows.Forms.TextBox()
+        Me.lblD6 = New System.Windows.Forms.TextBox()
+        Me.lblF6 = New System.Windows.Forms.TextBox()
+        Me.lblA5 = New System.Windows.Forms.TextBox()
+        Me.lblD5 = New System.Windows.Forms.TextBox()
+        Me.lblF5 = New System.Windows.Forms.TextBox()
+        Me.lblA4 = New System.Windows.Forms.TextBox()
+        Me.lblD4 = New System.Windows.Forms.TextBox()
+        Me.lblF4 = New System.Windows.Forms.TextBox()
+        Me.lblA3 = New System.Windows.Forms.TextBox()
+        Me.lblD3 = New System.Windows.Forms.TextBox()
+        Me.lblF3 = New System.Windows.Forms.TextBox()
+        Me.lblA2 = New System.Windows.Forms.TextBox()
+        Me.lblD2 = New System.Windows.Forms.TextBox()
+        Me.lblF2 = New System.Windows.Forms.TextBox()
+        Me.lblA1 = New System.Windows.Forms.TextBox()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.lblD1 = New System.Windows.Forms.TextBox()
+        Me.Label260 = New System.Windows.Forms.Label()
+        Me.lblF1 = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.lblMonat = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'YearTextBox
+        '
+        Me.YearTextBox.Location = New System.Drawing.Point(699, 38)
+        Me.YearTextBox.Name = "YearTextBox"
+        Me.YearTextBox.Size = New System.Drawing.Size(57, 20)
+        Me.YearTextBox.TabIndex = 1173
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(961, 7)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(70, 70)
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.PictureBox1.TabIndex = 1172
+        Me.PictureBox1.TabStop = False
+        '
+        'lblsDatei
+        '
+        Me.lblsDatei.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblsDatei.Location = New System.Drawing.Point(6, 323)
+        Me.lblsDatei.Name = "lblsDatei"
+        Me.lblsDatei.Size = New System.Drawing.Size(477, 117)
+        Me.lblsDatei.TabIndex = 1171
+        '
+        'Label267
+        '
+        Me.Label267.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label267.Location = New System.Drawing.Point(3, 301)
+        Me.Label267.Name = "Label267"
+        Me.Label267.Size = New System.Drawing.Size(116, 22)
+        Me.Label267.TabIndex = 1170
+        Me.Label267.Text = "geladene Datei: "
+        Me.Label267.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'Label9
+        '
+        Me.Label9.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.Location = New System.Drawing.Point(489, 8)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(210, 22)
+        Me.Label9.TabIndex = 1169
+        Me.Label9.Text = "Feiertage für Land/Bundesland:"
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'cbLand
+        '
+        Me.cbLand.FormattingEnabled = True
+        Me.cbLand.Items.AddRange(New Object() {"A-B  Burgenland", "A-K  Kärnten", "A-N  Niederösterreich", "A-O  Oberösterreich", "A-S  Salzburg", "A-ST  Steiermark", "A-T  Tirol", "A-V  Vorarlberg", "A-W  Wien", "B  -Belgien", "CH-AG  Aargau", "CH-AI  Appenzell-Innerrhoden", "CH-AR  Appenzell-Ausserrhoden", "CH-BE  Bern", "CH-BL  Basel-Landschaft", "CH-BS  Basel-Stadt", "CH-FR  Freiburg", "CH-GE  Genf", "CH-GL  Glarus", "CH-GR  Graubünden", "CH-JU  Jura", "CH-LU  Luzern", "CH-NE  Neuenburg", "CH-NW  Nidwalden", "CH-OW  Obwalden", "CH-SG  St. Gallen", "CH-SH  Schaffhausen", "CH-SO  Solothurn", "CH-SZ  Schwyz", "CH-TG  Thurgau", "CH-TI  Tessin", "CH-UR  Uri", "CH-VD  Waadt", "CH-VS  Wallis", "CH-ZG  Zug", "CH-ZH  Zürich", "CZ  -Tschechische Republik", "D-B  Berlin", "D-BB  Brandenburg", "D-BW  Baden-Württemberg", "D-BY  Bayern", "D-BYA  Bayern, nur Stadt Augsburg", "D-HB  Bremen", "D-HE  Hessen", "D-HH  Hamburg", "D-MV  Mecklenburg-Vorpommern", "D-NI  Niedersachsen", "D-NW  Nordrhein-Westfalen", "D-RP  Rheinland-Pfalz", "D-SH  Schleswig-Holstein", "D-SL  Saarland", "D-SN  Sachsen", "D-ST  Sachsen-Anhalt", "D-TH  Thüringen", "DK  -Dänemark", "EE  -Estland", "F  -Frankreich", "FI  -Finnland", "FL  -Liechtenstein", "GB  -United Kingdom", "HU  -Unganrn", "IE  -Irland", "L  -Luxemburg", "LT  -Litauen", "LV  -Lettland", "N  -Norwegen", "NL  -Niederlande", "PL  -Polen", "S  -Schweden"})
+        Me.cbLand.Location = New System.Drawing.Point(699, 8)
+        Me.cbLand.Name = "cbLand"
+        Me.cbLand.Size = New System.Drawing.Size(247, 21)
+        Me.cbLand.Sorted = True
+        Me.cbLand.TabIndex = 1168
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Arial Narrow", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Location = New System.Drawing.Point(955, 474)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(80, 15)
+        Me.Label6.TabIndex = 1167
+        Me.Label6.Text = "© NB1XYZ 2018"
+        '
+        'Label8
+        '
+        Me.Label8.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.Location = New System.Drawing.Point(788, 36)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(126, 22)
+        Me.Label8.TabIndex = 1166
+        Me.Label8.Text = "Anzahl Feiertage:"
+        Me.Label8.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'HolidayCountLabel
+        '
+        Me.HolidayCountLabel.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayCountLabel.Location = New System.Drawing.Point(909, 37)
+        Me.HolidayCountLabel.Name = "HolidayCountLabel"
+        Me.HolidayCountLabel.Size = New System.Drawing.Size(37, 20)
+        Me.HolidayCountLabel.TabIndex = 1165
+        Me.HolidayCountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'btStore
+        '
+        Me.btStore.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.btStore.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btStore.Location = New System.Drawing.Point(846, 467)
+        Me.btStore.Name = "btStore"
+        Me.btStore.Size = New System.Drawing.Size(104, 22)
+        Me.btStore.TabIndex = 1164
+        Me.btStore.Text = "Datei speichern"
+        Me.btStore.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btStore.UseVisualStyleBackColor = False
+        '
+        'btNext
+        '
+        Me.btNext.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.btNext.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btNext.Location = New System.Drawing.Point(928, 441)
+        Me.btNext.Name = "btNext"
+        Me.btNext.Size = New System.Drawing.Size(104, 22)
+        Me.btNext.TabIndex = 1163
+        Me.btNext.Text = "Monat vor  >"
+        Me.btNext.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.btNext.UseVisualStyleBackColor = False
+        '
+        'btBack
+        '
+        Me.btBack.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.btBack.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btBack.Location = New System.Drawing.Point(766, 441)
+        Me.btBack.Name = "btBack"
+        Me.btBack.Size = New System.Drawing.Size(104, 22)
+        Me.btBack.TabIndex = 1162
+        Me.btBack.Text = "<  Monat zurück"
+        Me.btBack.UseVisualStyleBackColor = False
+        '
+        'Label5
+        '
+        Me.Label5.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.Location = New System.Drawing.Point(489, 38)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(152, 22)
+        Me.Label5.TabIndex = 1159
+        Me.Label5.Text = "Feiertage für das Jahr:"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'NoteBox31
+        '
+        Me.NoteBox31.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox31.Location = New System.Drawing.Point(995, 397)
+        Me.NoteBox31.Name = "NoteBox31"
+        Me.NoteBox31.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox31.TabIndex = 1158
+        Me.NoteBox31.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox31
+        '
+        Me.DateBox31.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox31.Location = New System.Drawing.Point(765, 397)
+        Me.DateBox31.Name = "DateBox31"
+        Me.DateBox31.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox31.TabIndex = 1157
+        Me.DateBox31.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox31
+        '
+        Me.HolidayBox31.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox31.Location = New System.Drawing.Point(837, 397)
+        Me.HolidayBox31.Name = "HolidayBox31"
+        Me.HolidayBox31.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox31.TabIndex = 1156
+        '
+        'NoteBox30
+        '
+        Me.NoteBox30.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox30.Location = New System.Drawing.Point(995, 376)
+        Me.NoteBox30.Name = "NoteBox30"
+        Me.NoteBox30.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox30.TabIndex = 1155
+        Me.NoteBox30.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox30
+        '
+        Me.DateBox30.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox30.Location = New System.Drawing.Point(765, 376)
+        Me.DateBox30.Name = "DateBox30"
+        Me.DateBox30.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox30.TabIndex = 1154
+        Me.DateBox30.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox30
+        '
+        Me.HolidayBox30.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox30.Location = New System.Drawing.Point(837, 376)
+        Me.HolidayBox30.Name = "HolidayBox30"
+        Me.HolidayBox30.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox30.TabIndex = 1153
+        '
+        'NoteBox29
+        '
+        Me.NoteBox29.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox29.Location = New System.Drawing.Point(995, 355)
+        Me.NoteBox29.Name = "NoteBox29"
+        Me.NoteBox29.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox29.TabIndex = 1152
+        Me.NoteBox29.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox29
+        '
+        Me.DateBox29.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox29.Location = New System.Drawing.Point(765, 355)
+        Me.DateBox29.Name = "DateBox29"
+        Me.DateBox29.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox29.TabIndex = 1151
+        Me.DateBox29.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox29
+        '
+        Me.HolidayBox29.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox29.Location = New System.Drawing.Point(837, 355)
+        Me.HolidayBox29.Name = "HolidayBox29"
+        Me.HolidayBox29.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox29.TabIndex = 1150
+        '
+        'NoteBox28
+        '
+        Me.NoteBox28.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox28.Location = New System.Drawing.Point(995, 334)
+        Me.NoteBox28.Name = "NoteBox28"
+        Me.NoteBox28.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox28.TabIndex = 1149
+        Me.NoteBox28.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox28
+        '
+        Me.DateBox28.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox28.Location = New System.Drawing.Point(765, 334)
+        Me.DateBox28.Name = "DateBox28"
+        Me.DateBox28.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox28.TabIndex = 1148
+        Me.DateBox28.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox28
+        '
+        Me.HolidayBox28.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox28.Location = New System.Drawing.Point(837, 334)
+        Me.HolidayBox28.Name = "HolidayBox28"
+        Me.HolidayBox28.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox28.TabIndex = 1147
+        '
+        'NoteBox27
+        '
+        Me.NoteBox27.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox27.Location = New System.Drawing.Point(995, 313)
+        Me.NoteBox27.Name = "NoteBox27"
+        Me.NoteBox27.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox27.TabIndex = 1146
+        Me.NoteBox27.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox27
+        '
+        Me.DateBox27.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox27.Location = New System.Drawing.Point(765, 313)
+        Me.DateBox27.Name = "DateBox27"
+        Me.DateBox27.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox27.TabIndex = 1145
+        Me.DateBox27.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox27
+        '
+        Me.HolidayBox27.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox27.Location = New System.Drawing.Point(837, 313)
+        Me.HolidayBox27.Name = "HolidayBox27"
+        Me.HolidayBox27.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox27.TabIndex = 1144
+        '
+        'NoteBox26
+        '
+        Me.NoteBox26.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox26.Location = New System.Drawing.Point(995, 292)
+        Me.NoteBox26.Name = "NoteBox26"
+        Me.NoteBox26.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox26.TabIndex = 1143
+        Me.NoteBox26.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox26
+        '
+        Me.DateBox26.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox26.Location = New System.Drawing.Point(765, 292)
+        Me.DateBox26.Name = "DateBox26"
+        Me.DateBox26.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox26.TabIndex = 1142
+        Me.DateBox26.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox26
+        '
+        Me.HolidayBox26.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox26.Location = New System.Drawing.Point(837, 292)
+        Me.HolidayBox26.Name = "HolidayBox26"
+        Me.HolidayBox26.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox26.TabIndex = 1141
+        '
+        'NoteBox25
+        '
+        Me.NoteBox25.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox25.Location = New System.Drawing.Point(995, 271)
+        Me.NoteBox25.Name = "NoteBox25"
+        Me.NoteBox25.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox25.TabIndex = 1140
+        Me.NoteBox25.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox25
+        '
+        Me.DateBox25.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox25.Location = New System.Drawing.Point(765, 271)
+        Me.DateBox25.Name = "DateBox25"
+        Me.DateBox25.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox25.TabIndex = 1139
+        Me.DateBox25.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox25
+        '
+        Me.HolidayBox25.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox25.Location = New System.Drawing.Point(837, 271)
+        Me.HolidayBox25.Name = "HolidayBox25"
+        Me.HolidayBox25.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox25.TabIndex = 1138
+        '
+        'NoteBox24
+        '
+        Me.NoteBox24.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox24.Location = New System.Drawing.Point(995, 250)
+        Me.NoteBox24.Name = "NoteBox24"
+        Me.NoteBox24.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox24.TabIndex = 1137
+        Me.NoteBox24.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox24
+        '
+        Me.DateBox24.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox24.Location = New System.Drawing.Point(765, 250)
+        Me.DateBox24.Name = "DateBox24"
+        Me.DateBox24.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox24.TabIndex = 1136
+        Me.DateBox24.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox24
+        '
+        Me.HolidayBox24.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox24.Location = New System.Drawing.Point(837, 250)
+        Me.HolidayBox24.Name = "HolidayBox24"
+        Me.HolidayBox24.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox24.TabIndex = 1135
+        '
+        'NoteBox23
+        '
+        Me.NoteBox23.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox23.Location = New System.Drawing.Point(995, 229)
+        Me.NoteBox23.Name = "NoteBox23"
+        Me.NoteBox23.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox23.TabIndex = 1134
+        Me.NoteBox23.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox23
+        '
+        Me.DateBox23.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox23.Location = New System.Drawing.Point(765, 229)
+        Me.DateBox23.Name = "DateBox23"
+        Me.DateBox23.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox23.TabIndex = 1133
+        Me.DateBox23.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox23
+        '
+        Me.HolidayBox23.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox23.Location = New System.Drawing.Point(837, 229)
+        Me.HolidayBox23.Name = "HolidayBox23"
+        Me.HolidayBox23.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox23.TabIndex = 1132
+        '
+        'NoteBox22
+        '
+        Me.NoteBox22.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox22.Location = New System.Drawing.Point(995, 208)
+        Me.NoteBox22.Name = "NoteBox22"
+        Me.NoteBox22.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox22.TabIndex = 1131
+        Me.NoteBox22.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox22
+        '
+        Me.DateBox22.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox22.Location = New System.Drawing.Point(765, 208)
+        Me.DateBox22.Name = "DateBox22"
+        Me.DateBox22.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox22.TabIndex = 1130
+        Me.DateBox22.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox22
+        '
+        Me.HolidayBox22.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox22.Location = New System.Drawing.Point(837, 208)
+        Me.HolidayBox22.Name = "HolidayBox22"
+        Me.HolidayBox22.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox22.TabIndex = 1129
+        '
+        'NoteBox21
+        '
+        Me.NoteBox21.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox21.Location = New System.Drawing.Point(995, 187)
+        Me.NoteBox21.Name = "NoteBox21"
+        Me.NoteBox21.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox21.TabIndex = 1128
+        Me.NoteBox21.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox21
+        '
+        Me.DateBox21.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox21.Location = New System.Drawing.Point(765, 187)
+        Me.DateBox21.Name = "DateBox21"
+        Me.DateBox21.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox21.TabIndex = 1127
+        Me.DateBox21.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox21
+        '
+        Me.HolidayBox21.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox21.Location = New System.Drawing.Point(837, 187)
+        Me.HolidayBox21.Name = "HolidayBox21"
+        Me.HolidayBox21.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox21.TabIndex = 1126
+        '
+        'NoteBox20
+        '
+        Me.NoteBox20.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox20.Location = New System.Drawing.Point(995, 166)
+        Me.NoteBox20.Name = "NoteBox20"
+        Me.NoteBox20.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox20.TabIndex = 1125
+        Me.NoteBox20.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox20
+        '
+        Me.DateBox20.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox20.Location = New System.Drawing.Point(765, 166)
+        Me.DateBox20.Name = "DateBox20"
+        Me.DateBox20.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox20.TabIndex = 1124
+        Me.DateBox20.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox20
+        '
+        Me.HolidayBox20.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox20.Location = New System.Drawing.Point(837, 166)
+        Me.HolidayBox20.Name = "HolidayBox20"
+        Me.HolidayBox20.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox20.TabIndex = 1123
+        '
+        'NoteBox19
+        '
+        Me.NoteBox19.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox19.Location = New System.Drawing.Point(995, 145)
+        Me.NoteBox19.Name = "NoteBox19"
+        Me.NoteBox19.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox19.TabIndex = 1122
+        Me.NoteBox19.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox19
+        '
+        Me.DateBox19.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox19.Location = New System.Drawing.Point(765, 145)
+        Me.DateBox19.Name = "DateBox19"
+        Me.DateBox19.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox19.TabIndex = 1121
+        Me.DateBox19.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox19
+        '
+        Me.HolidayBox19.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox19.Location = New System.Drawing.Point(837, 145)
+        Me.HolidayBox19.Name = "HolidayBox19"
+        Me.HolidayBox19.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox19.TabIndex = 1120
+        '
+        'NoteBox18
+        '
+        Me.NoteBox18.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NoteBox18.Location = New System.Drawing.Point(995, 124)
+        Me.NoteBox18.Name = "NoteBox18"
+        Me.NoteBox18.Size = New System.Drawing.Size(37, 22)
+        Me.NoteBox18.TabIndex = 1119
+        Me.NoteBox18.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'DateBox18
+        '
+        Me.DateBox18.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DateBox18.Location = New System.Drawing.Point(765, 124)
+        Me.DateBox18.Name = "DateBox18"
+        Me.DateBox18.Size = New System.Drawing.Size(73, 22)
+        Me.DateBox18.TabIndex = 1118
+        Me.DateBox18.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'HolidayBox18
+        '
+        Me.HolidayBox18.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HolidayBox18.Location = New System.Drawing.Point(837, 124)
+        Me.HolidayBox18.Name = "HolidayBox18"
+        Me.HolidayBox18.Size = New System.Drawing.Size(159, 22)
+        Me.HolidayBox18.TabIndex = 1117
+        '
+        'lblA17
+        '
+        Me.lblA17.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA17.Location = New System.Drawing.Point(995, 103)
+        Me.lblA17.Name = "lblA17"
+        Me.lblA17.Size = New System.Drawing.Size(37, 22)
+        Me.lblA17.TabIndex = 1116
+        Me.lblA17.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label1
+        '
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label1.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(995, 80)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(37, 20)
+        Me.Label1.TabIndex = 1115
+        Me.Label1.Text = "aktiv"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblD17
+        '
+        Me.lblD17.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD17.Location = New System.Drawing.Point(765, 103)
+        Me.lblD17.Name = "lblD17"
+        Me.lblD17.Size = New System.Drawing.Size(73, 22)
+        Me.lblD17.TabIndex = 1114
+        Me.lblD17.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label3
+        '
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label3.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(765, 80)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(73, 20)
+        Me.Label3.TabIndex = 1113
+        Me.Label3.Text = "Datum"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblF17
+        '
+        Me.lblF17.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF17.Location = New System.Drawing.Point(837, 103)
+        Me.lblF17.Name = "lblF17"
+        Me.lblF17.Size = New System.Drawing.Size(159, 22)
+        Me.lblF17.TabIndex = 1112
+        '
+        'Label4
+        '
+        Me.Label4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label4.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(837, 80)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(159, 20)
+        Me.Label4.TabIndex = 1111
+        Me.Label4.Text = "Feiertasgbezeichnung"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblA16
+        '
+        Me.lblA16.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA16.Location = New System.Drawing.Point(719, 418)
+        Me.lblA16.Name = "lblA16"
+        Me.lblA16.Size = New System.Drawing.Size(37, 22)
+        Me.lblA16.TabIndex = 1110
+        Me.lblA16.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD16
+        '
+        Me.lblD16.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD16.Location = New System.Drawing.Point(489, 418)
+        Me.lblD16.Name = "lblD16"
+        Me.lblD16.Size = New System.Drawing.Size(73, 22)
+        Me.lblD16.TabIndex = 1109
+        Me.lblD16.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF16
+        '
+        Me.lblF16.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF16.Location = New System.Drawing.Point(561, 418)
+        Me.lblF16.Name = "lblF16"
+        Me.lblF16.Size = New System.Drawing.Size(159, 22)
+        Me.lblF16.TabIndex = 1108
+        '
+        'lblA15
+        '
+        Me.lblA15.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA15.Location = New System.Drawing.Point(719, 397)
+        Me.lblA15.Name = "lblA15"
+        Me.lblA15.Size = New System.Drawing.Size(37, 22)
+        Me.lblA15.TabIndex = 1107
+        Me.lblA15.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD15
+        '
+        Me.lblD15.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD15.Location = New System.Drawing.Point(489, 397)
+        Me.lblD15.Name = "lblD15"
+        Me.lblD15.Size = New System.Drawing.Size(73, 22)
+        Me.lblD15.TabIndex = 1106
+        Me.lblD15.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF15
+        '
+        Me.lblF15.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF15.Location = New System.Drawing.Point(561, 397)
+        Me.lblF15.Name = "lblF15"
+        Me.lblF15.Size = New System.Drawing.Size(159, 22)
+        Me.lblF15.TabIndex = 1105
+        '
+        'lblA14
+        '
+        Me.lblA14.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA14.Location = New System.Drawing.Point(719, 376)
+        Me.lblA14.Name = "lblA14"
+        Me.lblA14.Size = New System.Drawing.Size(37, 22)
+        Me.lblA14.TabIndex = 1104
+        Me.lblA14.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD14
+        '
+        Me.lblD14.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD14.Location = New System.Drawing.Point(489, 376)
+        Me.lblD14.Name = "lblD14"
+        Me.lblD14.Size = New System.Drawing.Size(73, 22)
+        Me.lblD14.TabIndex = 1103
+        Me.lblD14.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF14
+        '
+        Me.lblF14.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF14.Location = New System.Drawing.Point(561, 376)
+        Me.lblF14.Name = "lblF14"
+        Me.lblF14.Size = New System.Drawing.Size(159, 22)
+        Me.lblF14.TabIndex = 1102
+        '
+        'lblA13
+        '
+        Me.lblA13.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA13.Location = New System.Drawing.Point(719, 355)
+        Me.lblA13.Name = "lblA13"
+        Me.lblA13.Size = New System.Drawing.Size(37, 22)
+        Me.lblA13.TabIndex = 1101
+        Me.lblA13.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD13
+        '
+        Me.lblD13.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD13.Location = New System.Drawing.Point(489, 355)
+        Me.lblD13.Name = "lblD13"
+        Me.lblD13.Size = New System.Drawing.Size(73, 22)
+        Me.lblD13.TabIndex = 1100
+        Me.lblD13.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF13
+        '
+        Me.lblF13.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF13.Location = New System.Drawing.Point(561, 355)
+        Me.lblF13.Name = "lblF13"
+        Me.lblF13.Size = New System.Drawing.Size(159, 22)
+        Me.lblF13.TabIndex = 1099
+        '
+        'lblA12
+        '
+        Me.lblA12.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA12.Location = New System.Drawing.Point(719, 334)
+        Me.lblA12.Name = "lblA12"
+        Me.lblA12.Size = New System.Drawing.Size(37, 22)
+        Me.lblA12.TabIndex = 1098
+        Me.lblA12.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD12
+        '
+        Me.lblD12.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD12.Location = New System.Drawing.Point(489, 334)
+        Me.lblD12.Name = "lblD12"
+        Me.lblD12.Size = New System.Drawing.Size(73, 22)
+        Me.lblD12.TabIndex = 1097
+        Me.lblD12.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF12
+        '
+        Me.lblF12.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF12.Location = New System.Drawing.Point(561, 334)
+        Me.lblF12.Name = "lblF12"
+        Me.lblF12.Size = New System.Drawing.Size(159, 22)
+        Me.lblF12.TabIndex = 1096
+        '
+        'lblA11
+        '
+        Me.lblA11.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA11.Location = New System.Drawing.Point(719, 313)
+        Me.lblA11.Name = "lblA11"
+        Me.lblA11.Size = New System.Drawing.Size(37, 22)
+        Me.lblA11.TabIndex = 1095
+        Me.lblA11.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD11
+        '
+        Me.lblD11.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD11.Location = New System.Drawing.Point(489, 313)
+        Me.lblD11.Name = "lblD11"
+        Me.lblD11.Size = New System.Drawing.Size(73, 22)
+        Me.lblD11.TabIndex = 1094
+        Me.lblD11.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF11
+        '
+        Me.lblF11.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF11.Location = New System.Drawing.Point(561, 313)
+        Me.lblF11.Name = "lblF11"
+        Me.lblF11.Size = New System.Drawing.Size(159, 22)
+        Me.lblF11.TabIndex = 1093
+        '
+        'lblA10
+        '
+        Me.lblA10.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA10.Location = New System.Drawing.Point(719, 292)
+        Me.lblA10.Name = "lblA10"
+        Me.lblA10.Size = New System.Drawing.Size(37, 22)
+        Me.lblA10.TabIndex = 1092
+        Me.lblA10.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD10
+        '
+        Me.lblD10.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD10.Location = New System.Drawing.Point(489, 292)
+        Me.lblD10.Name = "lblD10"
+        Me.lblD10.Size = New System.Drawing.Size(73, 22)
+        Me.lblD10.TabIndex = 1091
+        Me.lblD10.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF10
+        '
+        Me.lblF10.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF10.Location = New System.Drawing.Point(561, 292)
+        Me.lblF10.Name = "lblF10"
+        Me.lblF10.Size = New System.Drawing.Size(159, 22)
+        Me.lblF10.TabIndex = 1090
+        '
+        'lblA9
+        '
+        Me.lblA9.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA9.Location = New System.Drawing.Point(719, 271)
+        Me.lblA9.Name = "lblA9"
+        Me.lblA9.Size = New System.Drawing.Size(37, 22)
+        Me.lblA9.TabIndex = 1089
+        Me.lblA9.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD9
+        '
+        Me.lblD9.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD9.Location = New System.Drawing.Point(489, 271)
+        Me.lblD9.Name = "lblD9"
+        Me.lblD9.Size = New System.Drawing.Size(73, 22)
+        Me.lblD9.TabIndex = 1088
+        Me.lblD9.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF9
+        '
+        Me.lblF9.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF9.Location = New System.Drawing.Point(561, 271)
+        Me.lblF9.Name = "lblF9"
+        Me.lblF9.Size = New System.Drawing.Size(159, 22)
+        Me.lblF9.TabIndex = 1087
+        '
+        'lblA8
+        '
+        Me.lblA8.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA8.Location = New System.Drawing.Point(719, 250)
+        Me.lblA8.Name = "lblA8"
+        Me.lblA8.Size = New System.Drawing.Size(37, 22)
+        Me.lblA8.TabIndex = 1086
+        Me.lblA8.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD8
+        '
+        Me.lblD8.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD8.Location = New System.Drawing.Point(489, 250)
+        Me.lblD8.Name = "lblD8"
+        Me.lblD8.Size = New System.Drawing.Size(73, 22)
+        Me.lblD8.TabIndex = 1085
+        Me.lblD8.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF8
+        '
+        Me.lblF8.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF8.Location = New System.Drawing.Point(561, 250)
+        Me.lblF8.Name = "lblF8"
+        Me.lblF8.Size = New System.Drawing.Size(159, 22)
+        Me.lblF8.TabIndex = 1084
+        '
+        'lblA7
+        '
+        Me.lblA7.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA7.Location = New System.Drawing.Point(719, 229)
+        Me.lblA7.Name = "lblA7"
+        Me.lblA7.Size = New System.Drawing.Size(37, 22)
+        Me.lblA7.TabIndex = 1083
+        Me.lblA7.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD7
+        '
+        Me.lblD7.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD7.Location = New System.Drawing.Point(489, 229)
+        Me.lblD7.Name = "lblD7"
+        Me.lblD7.Size = New System.Drawing.Size(73, 22)
+        Me.lblD7.TabIndex = 1082
+        Me.lblD7.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF7
+        '
+        Me.lblF7.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF7.Location = New System.Drawing.Point(561, 229)
+        Me.lblF7.Name = "lblF7"
+        Me.lblF7.Size = New System.Drawing.Size(159, 22)
+        Me.lblF7.TabIndex = 1081
+        '
+        'lblA6
+        '
+        Me.lblA6.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA6.Location = New System.Drawing.Point(719, 208)
+        Me.lblA6.Name = "lblA6"
+        Me.lblA6.Size = New System.Drawing.Size(37, 22)
+        Me.lblA6.TabIndex = 1080
+        Me.lblA6.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD6
+        '
+        Me.lblD6.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD6.Location = New System.Drawing.Point(489, 208)
+        Me.lblD6.Name = "lblD6"
+        Me.lblD6.Size = New System.Drawing.Size(73, 22)
+        Me.lblD6.TabIndex = 1079
+        Me.lblD6.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF6
+        '
+        Me.lblF6.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF6.Location = New System.Drawing.Point(561, 208)
+        Me.lblF6.Name = "lblF6"
+        Me.lblF6.Size = New System.Drawing.Size(159, 22)
+        Me.lblF6.TabIndex = 1078
+        '
+        'lblA5
+        '
+        Me.lblA5.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA5.Location = New System.Drawing.Point(719, 187)
+        Me.lblA5.Name = "lblA5"
+        Me.lblA5.Size = New System.Drawing.Size(37, 22)
+        Me.lblA5.TabIndex = 1077
+        Me.lblA5.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD5
+        '
+        Me.lblD5.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD5.Location = New System.Drawing.Point(489, 187)
+        Me.lblD5.Name = "lblD5"
+        Me.lblD5.Size = New System.Drawing.Size(73, 22)
+        Me.lblD5.TabIndex = 1076
+        Me.lblD5.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF5
+        '
+        Me.lblF5.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF5.Location = New System.Drawing.Point(561, 187)
+        Me.lblF5.Name = "lblF5"
+        Me.lblF5.Size = New System.Drawing.Size(159, 22)
+        Me.lblF5.TabIndex = 1075
+        '
+        'lblA4
+        '
+        Me.lblA4.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA4.Location = New System.Drawing.Point(719, 166)
+        Me.lblA4.Name = "lblA4"
+        Me.lblA4.Size = New System.Drawing.Size(37, 22)
+        Me.lblA4.TabIndex = 1074
+        Me.lblA4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD4
+        '
+        Me.lblD4.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD4.Location = New System.Drawing.Point(489, 166)
+        Me.lblD4.Name = "lblD4"
+        Me.lblD4.Size = New System.Drawing.Size(73, 22)
+        Me.lblD4.TabIndex = 1073
+        Me.lblD4.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF4
+        '
+        Me.lblF4.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF4.Location = New System.Drawing.Point(561, 166)
+        Me.lblF4.Name = "lblF4"
+        Me.lblF4.Size = New System.Drawing.Size(159, 22)
+        Me.lblF4.TabIndex = 1072
+        '
+        'lblA3
+        '
+        Me.lblA3.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA3.Location = New System.Drawing.Point(719, 145)
+        Me.lblA3.Name = "lblA3"
+        Me.lblA3.Size = New System.Drawing.Size(37, 22)
+        Me.lblA3.TabIndex = 1071
+        Me.lblA3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD3
+        '
+        Me.lblD3.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD3.Location = New System.Drawing.Point(489, 145)
+        Me.lblD3.Name = "lblD3"
+        Me.lblD3.Size = New System.Drawing.Size(73, 22)
+        Me.lblD3.TabIndex = 1070
+        Me.lblD3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF3
+        '
+        Me.lblF3.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF3.Location = New System.Drawing.Point(561, 145)
+        Me.lblF3.Name = "lblF3"
+        Me.lblF3.Size = New System.Drawing.Size(159, 22)
+        Me.lblF3.TabIndex = 1069
+        '
+        'lblA2
+        '
+        Me.lblA2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA2.Location = New System.Drawing.Point(719, 124)
+        Me.lblA2.Name = "lblA2"
+        Me.lblA2.Size = New System.Drawing.Size(37, 22)
+        Me.lblA2.TabIndex = 1068
+        Me.lblA2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD2
+        '
+        Me.lblD2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD2.Location = New System.Drawing.Point(489, 124)
+        Me.lblD2.Name = "lblD2"
+        Me.lblD2.Size = New System.Drawing.Size(73, 22)
+        Me.lblD2.TabIndex = 1067
+        Me.lblD2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF2
+        '
+        Me.lblF2.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF2.Location = New System.Drawing.Point(561, 124)
+        Me.lblF2.Name = "lblF2"
+        Me.lblF2.Size = New System.Drawing.Size(159, 22)
+        Me.lblF2.TabIndex = 1066
+        '
+        'lblA1
+        '
+        Me.lblA1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA1.Location = New System.Drawing.Point(719, 103)
+        Me.lblA1.Name = "lblA1"
+        Me.lblA1.Size = New System.Drawing.Size(37, 22)
+        Me.lblA1.TabIndex = 1065
+        Me.lblA1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label17
+        '
+        Me.Label17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label17.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label17.Location = New System.Drawing.Point(719, 80)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(37, 20)
+        Me.Label17.TabIndex = 1064
+        Me.Label17.Text = "aktiv"
+        Me.Label17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblD1
+        '
+        Me.lblD1.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD1.Location = New System.Drawing.Point(489, 103)
+        Me.lblD1.Name = "lblD1"
+        Me.lblD1.Size = New System.Drawing.Size(73, 22)
+        Me.lblD1.TabIndex = 1063
+        Me.lblD1.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'Label260
+        '
+        Me.Label260.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label260.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label260.Location = New System.Drawing.Point(489, 80)
+        Me.Label260.Name = "Label260"
+        Me.Label260.Size = New System.Drawing.Size(73, 20)
+        Me.Label260.TabIndex = 1062
+        Me.Label260.Text = "Datum"
+        Me.Label260.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblF1
+        '
+        Me.lblF1.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF1.Location = New System.Drawing.Point(561, 103)
+        Me.lblF1.Name = "lblF1"
+        Me.lblF1.Size = New System.Drawing.Size(159, 22)
+        Me.lblF1.TabIndex = 1061
+        '
+        'Label2
+        '
+        Me.Label2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Label2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(561, 80)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(159, 20)
+        Me.Label2.TabIndex = 1060
+        Me.Label2.Text = "Feiertagsbezeichnung"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblMonat
+        '
+        Me.lblMonat.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblMonat.Location = New System.Drawing.Point(489, 59)
+        Me.lblMonat.Name = "lblMonat"
+        Me.lblMonat.Size = New System.Drawing.Size(159, 22)
+        Me.lblMonat.TabIndex = 1160
+        Me.lblMonat.Text = "Januar"
+        Me.lblMonat.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label7
+        '
+        Me.Label7.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label7.Location = New System.Drawing.Point(3, 5)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(480, 298)
+        Me.Label7.TabIndex = 1161
+        Me.Label7.Text = resources.GetString("Label7.Text")
+        '
+        'frmFeiertage
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1039, 493)
+        Me.Controls.Add(Me.YearTextBox)
+        Me.Controls.Add(Me.PictureBox1)
+        Me.Controls.Add(Me.lblsDatei)
+        Me.Controls.Add(Me.Label267)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.cbLand)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.HolidayCountLabel)
+        Me.Controls.Add(Me.btStore)
+        Me.Controls.Add(Me.btNext)
+        Me.Controls.Add(Me.btBack)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.NoteBox31)
+        Me.Controls.Add(Me.DateBox31)
+        Me.Controls.Add(Me.HolidayBox31)
+        Me.Controls.Add(Me.NoteBox30)
+        Me.Controls.Add(Me.DateBox30)
+        Me.Controls.Add(Me.HolidayBox30)
+        Me.Controls.Add(Me.NoteBox29)
+        Me.Controls.Add(Me.DateBox29)
+        Me.Controls.Add(Me.HolidayBox29)
+        Me.Controls.Add(Me.NoteBox28)
+        Me.Controls.Add(Me.DateBox28)
+        Me.Controls.Add(Me.HolidayBox28)
+        Me.Controls.Add(Me.NoteBox27)
+        Me.Controls.Add(Me.DateBox27)
+        Me.Controls.Add(Me.HolidayBox27)
+        Me.Controls.Add(Me.NoteBox26)
+        Me.Controls.Add(Me.DateBox26)
+        Me.Controls.Add(Me.HolidayBox26)
+        Me.Controls.Add(Me.NoteBox25)
+        Me.Controls.Add(Me.DateBox25)
+        Me.Controls.Add(Me.HolidayBox25)
+        Me.Controls.Add(Me.NoteBox24)
+        Me.Controls.Add(Me.DateBox24)
+        Me.Controls.Add(Me.HolidayBox24)
+        Me.Controls.Add(Me.NoteBox23)
+        Me.Controls.Add(Me.DateBox23)
+        Me.Controls.Add(Me.HolidayBox23)
+        Me.Controls.Add(Me.NoteBox22)
+        Me.Controls.Add(Me.DateBox22)
+        Me.Controls.Add(Me.HolidayBox22)
+        Me.Controls.Add(Me.NoteBox21)
+        Me.Controls.Add(Me.DateBox21)
+        Me.Controls.Add(Me.HolidayBox21)
+        Me.Controls.Add(Me.NoteBox20)
+        Me.Controls.Add(Me.DateBox20)
+        Me.Controls.Add(Me.HolidayBox20)
+        Me.Controls.Add(Me.NoteBox19)
+        Me.Controls.Add(Me.DateBox19)
+        Me.Controls.Add(Me.HolidayBox19)
+        Me.Controls.Add(Me.NoteBox18)
+        Me.Controls.Add(Me.DateBox18)
+        Me.Controls.Add(Me.HolidayBox18)
+        Me.Controls.Add(Me.lblA17)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblD17)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.lblF17)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.lblA16)
+        Me.Controls.Add(Me.lblD16)
+        Me.Controls.Add(Me.lblF16)
+        Me.Controls.Add(Me.lblA15)
+        Me.Controls.Add(Me.lblD15)
+        Me.Controls.Add(Me.lblF15)
+        Me.Controls.Add(Me.lblA14)
+        Me.Controls.Add(Me.lblD14)
+        Me.Controls.Add(Me.lblF14)
+        Me.Controls.Add(Me.lblA13)
+        Me.Controls.Add(Me.lblD13)
+        Me.Controls.Add(Me.lblF13)
+        Me.Controls.Add(Me.lblA12)
+        Me.Controls.Add(Me.lblD12)
+        Me.Controls.Add(Me.lblF12)
+        Me.Controls.Add(Me.lblA11)
+        Me.Controls.Add(Me.lblD11)
+        Me.Controls.Add(Me.lblF11)
+        Me.Controls.Add(Me.lblA10)
+        Me.Controls.Add(Me.lblD10)
+        Me.Controls.Add(Me.lblF10)
+        Me.Controls.Add(Me.lblA9)
+        Me.Controls.Add(Me.lblD9)
+        Me.Controls.Add(Me.lblF9)
+        Me.Controls.Add(Me.lblA8)
+        Me.Controls.Add(Me.lblD8)
+        Me.Controls.Add(Me.lblF8)
+        Me.Controls.Add(Me.lblA7)
+        Me.Controls.Add(Me.lblD7)
+        Me.Controls.Add(Me.lblF7)
+        Me.Controls.Add(Me.lblA6)
+        Me.Controls.Add(Me.lblD6)
+        Me.Controls.Add(Me.lblF6)
+        Me.Controls.Add(Me.lblA5)
+        Me.Controls.Add(Me.lblD5)
+        Me.Controls.Add(Me.lblF5)
+        Me.Controls.Add(Me.lblA4)
+        Me.Controls.Add(Me.lblD4)
+        Me.Controls.Add(Me.lblF4)
+        Me.Controls.Add(Me.lblA3)
+        Me.Controls.Add(Me.lblD3)
+        Me.Controls.Add(Me.lblF3)
+        Me.Controls.Add(Me.lblA2)
+        Me.Controls.Add(Me.lblD2)
+        Me.Controls.Add(Me.lblF2)
+        Me.Controls.Add(Me.lblA1)
+        Me.Controls.Add(Me.Label17)
+        Me.Controls.Add(Me.lblD1)
+        Me.Controls.Add(Me.Label260)
+        Me.Controls.Add(Me.lblF1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.lblMonat)
+        Me.Controls.Add(Me.Label7)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frmFeiertage"
+        Me.Text = "Feiertage"
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class
