@@ -12,7 +12,7 @@ Partial Public Class Form1
         InitializeComponent()
     End Sub
 
-    Private Sub FeiertageFürEinJahrEditierenToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub FeiertageFürEinJahrEditierenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeiertageFürEinJahrEditierenToolStripMenuItem.Click
         frmFeiertage.Show()
     End Sub
     ''' <summary>
@@ -148,7 +148,7 @@ L0:
     ''' <summary>
     ''' One year back on the first calendar. The month stays, and the year is held at 1583 or later.
     ''' </summary>
-    Private Sub BtJZ_Click(sender As Object, e As EventArgs) Handles BtJZ.Click
+    Private Sub BtJZ_Click(sender As Object, e As EventArgs) Handles YearBackLabel.Click
         WorkdayCountLabel.Text = ""
         iMonat = 0
         AlleTageLightGray()
@@ -181,7 +181,7 @@ L0:
     ''' <summary>
     ''' One year forward on the first calendar. The month stays.
     ''' </summary>
-    Private Sub BtJV_Click(sender As Object, e As EventArgs) Handles BtJV.Click
+    Private Sub BtJV_Click(sender As Object, e As EventArgs) Handles YearForwardLabel.Click
         WorkdayCountLabel.Text = ""
         iMonat = 0
         AlleTageLightGray()
@@ -325,7 +325,7 @@ L0:
     ''' <summary>
     ''' One month back on the first calendar. From Januar it wraps to Dezember of the previous year.
     ''' </summary>
-    Private Sub BtMZ_Click(sender As Object, e As EventArgs) Handles BtMZ.Click
+    Private Sub BtMZ_Click(sender As Object, e As EventArgs) Handles PreviousMonthLabel.Click
         WorkdayCountLabel.Text = ""
         iMonat = 0
         AlleTageLightGray()
@@ -372,7 +372,7 @@ L0:
     ''' <summary>
     ''' One month forward on the first calendar. From Dezember it wraps to Januar of the next year.
     ''' </summary>
-    Private Sub BtMV_Click(sender As Object, e As EventArgs) Handles BtMV.Click
+    Private Sub BtMV_Click(sender As Object, e As EventArgs) Handles NextMonthLabel.Click
         WorkdayCountLabel.Text = ""
         iMonat = 0
         AlleTageLightGray()
@@ -410,7 +410,7 @@ L0:
     ''' Same steps as BtJZ_Click but for the second calendar. It uses iMonat1, iJahr1, the labels
     ''' ending in 1 and _anchorIndexSecond, and leaves the first grid untouched.
     ''' </summary>
-    Private Sub BtJZ1_Click(sender As Object, e As EventArgs) Handles BtJZ1.Click
+    Private Sub BtJZ1_Click(sender As Object, e As EventArgs) Handles YearBackLabelTwo.Click
         WorkdayCountLabel.Text = ""
         iMonat1 = 0
         AlleTageLightGray1()
@@ -441,7 +441,7 @@ L0:
     ''' <summary>
     ''' One year forward on the second calendar.
     ''' </summary>
-    Private Sub BtJV1_Click(sender As Object, e As EventArgs) Handles BtJV1.Click
+    Private Sub BtJV1_Click(sender As Object, e As EventArgs) Handles YearForwardLabelTwo.Click
         WorkdayCountLabel.Text = ""
         iMonat1 = 0
         AlleTageLightGray1()
@@ -572,7 +572,7 @@ L0:
     ''' One month back on the second calendar. From Januar it wraps to Dezember of the previous
     ''' year, with the same floor of 1583 as the first calendar.
     ''' </summary>
-    Private Sub BtMZ1_Click(sender As Object, e As EventArgs) Handles BtMZ1.Click
+    Private Sub BtMZ1_Click(sender As Object, e As EventArgs) Handles MonthBackLabel.Click
         WorkdayCountLabel.Text = ""
         iMonat1 = 0
         AlleTageLightGray1()
@@ -613,7 +613,7 @@ L0:
     ''' <summary>
     ''' One month forward on the second calendar. From Dezember it wraps to Januar of the next year.
     ''' </summary>
-    Private Sub BtMV1_Click(sender As Object, e As EventArgs) Handles BtMV1.Click
+    Private Sub BtMV1_Click(sender As Object, e As EventArgs) Handles MonthForwardLabel.Click
         WorkdayCountLabel.Text = ""
         iMonat1 = 0
         AlleTageLightGray1()

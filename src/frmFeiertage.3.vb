@@ -175,7 +175,7 @@ Partial Public Class frmFeiertage
 	''' The values set here already match sLand and iJahr, so both TextChanged handlers stop at
 	''' their first check instead of reloading.
 	''' </summary>
-	Private Sub frmFeiertage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub frmFeiertage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		cbLand.Text = sLand
 		YearTextBox.Text = CStr(iJahr)
 		FeiertageEintragenBei_frmFeiertage(1, iJahr)
@@ -210,10 +210,9 @@ Partial Public Class frmFeiertage
 				AlleFelderLoeschen()
 				arrFeier(0, 0) = sLand
 				For RowIndex = 1 To iL
-					' DateSerial carries days past a month's end into the following months. With
-					' lblMonat on January, day 32 becomes 1 February, so row n is the nth day of
-					' the year; any other month in lblMonat shifts every row.
-					arrFeier(RowIndex, 0) = CStr(DateSerial(CInt(YearTextBox.Text), Monat2N(lblMonat.Text), 1 + RowIndex - 1))
+					' DateSerial carries days past a month's end into the following months, so
+					' day 32 of January becomes 1 February and row n is the nth day of the year.
+					arrFeier(RowIndex, 0) = CStr(DateSerial(CInt(YearTextBox.Text), 1, 1 + RowIndex - 1))
 					Feiertag(CDate(arrFeier(RowIndex, 0)))
 					arrFeier(RowIndex, 1) = TitleText
 				Next RowIndex
@@ -226,7 +225,7 @@ Partial Public Class frmFeiertage
 			Dim iAnfangPos As Integer
 			Dim iEndPos As Integer
 			Dim mySR As System.IO.StreamReader
-			If System.IO.File.Exists(sPfad & "\" & "Feiertage" & YearTextBox.Text & ".dat") Then
+			If System.IO.File.Exists(sPfad & "\" & "Feiertage" & YearTextBox.Text & ".fda") Then
 				If System.DateTime.IsLeapYear(CInt(YearTextBox.Text)) Then
 					iL = 366
 				Else
@@ -291,7 +290,7 @@ L0:
 				AlleFelderLoeschen()
 				arrFeier(0, 0) = sLand
 				For RowIndex = 1 To iL
-					arrFeier(RowIndex, 0) = CStr(DateSerial(CInt(YearTextBox.Text), Monat2N(lblMonat.Text), 1 + RowIndex - 1))
+					arrFeier(RowIndex, 0) = CStr(DateSerial(CInt(YearTextBox.Text), 1, 1 + RowIndex - 1))
 					Feiertag(CDate(arrFeier(RowIndex, 0)))
 					arrFeier(RowIndex, 1) = TitleText
 				Next RowIndex

@@ -648,9 +648,9 @@ Partial Public Class frmFeiertage
 		End Select
 	End Sub
 	''' <summary>
-	''' Same pipe-to-slash rule as lblF1, applied to lblA8.
+	''' Same pipe-to-slash rule as lblF1.
 	''' </summary>
-	Private Sub lblF8_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA8.KeyPress
+	Private Sub lblF8_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblF8.KeyPress
 		bolChangedF = True
 		Select Case eventArgs.KeyChar
 			Case "|"
@@ -748,9 +748,9 @@ Partial Public Class frmFeiertage
 		End Select
 	End Sub
 	''' <summary>
-	''' Same pipe-to-slash rule as lblF1, applied to NoteBox18.
+	''' Same pipe-to-slash rule as lblF1.
 	''' </summary>
-	Private Sub lblF18_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox18.KeyPress
+	Private Sub lblF18_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles HolidayBox18.KeyPress
 		bolChangedF = True
 		Select Case eventArgs.KeyChar
 			Case "|"
@@ -760,7 +760,7 @@ Partial Public Class frmFeiertage
 	''' <summary>
 	''' Same pipe-to-slash rule as lblF1.
 	''' </summary>
-	Private Sub lblF19_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblF19.KeyPress
+	Private Sub lblF19_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles HolidayBox19.KeyPress
 		bolChangedF = True
 		Select Case eventArgs.KeyChar
 			Case "|"
