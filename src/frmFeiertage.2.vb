@@ -164,6 +164,12 @@ FehlerBehandlung:
         ' A year outside 1990 to 2100 returns before any box is written, so the previous display
         ' stays.
         If iJ < 1990 Or iJ > 2100 Then Exit Sub
+        ' "Anzahl Feiertage" counts the days of the whole year that carry a name.
+        Dim iAnzahl As Integer
+        For iZeile As Integer = 1 To 366
+            If arrFeier(iZeile, 1) <> "" Then iAnzahl = iAnzahl + 1
+        Next iZeile
+        HolidayCountLabel.Text = CStr(iAnzahl)
 
         Dim iArrayAnfang As Integer
         ' This method does not check the month number. A value that matches no case leaves

@@ -270,7 +270,7 @@ L0:
 		On Error GoTo L0
 		' The text is compared as a number with iJahr. An empty box fails that conversion and
 		' jumps to L0, and partial input such as "20" fails the range check, so only a complete
-		' year from 1990 to 2100 loads anything.
+		' year from 1990 to 2100 loads anything. iJahr holds the year that is in the table.
 		If YearTextBox.Text = iJahr Then Exit Sub
 		If CDbl(YearTextBox.Text) >= 1990 And CDbl(YearTextBox.Text) <= 2100 Then
 			Dim iL As Integer
@@ -336,6 +336,7 @@ L0:
 				Loop 
 				mySR.Close()
 			End If
+			iJahr = CInt(YearTextBox.Text)
 			lblsDatei.Text = sPfad & "\" & "Feiertage" & YearTextBox.Text & ".fda"
 		Else
 			Exit Sub

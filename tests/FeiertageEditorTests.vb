@@ -64,7 +64,7 @@ Public Class FeiertageEditorTests
         JahrEintippen("2029")
         Assert.Equal("01.01.2029", ed.lblD1.Text)
         JahrEintippen("2027")
-        Assert.Equal({"Januar", "01.01.2027", "Neujahrstag"}, {ed.lblMonat.Text, ed.lblD1.Text, ed.lblF1.Text})
+        Assert.Equal({"Januar", "01.01.2027", "Neujahrstag", "16"}, {ed.lblMonat.Text, ed.lblD1.Text, ed.lblF1.Text, ed.HolidayCountLabel.Text})
         Antworte(DialogResult.No, Sub() ed.btNext.PerformClick())
         Assert.Equal("Tag/X", ed.lblF8.Text)
         ed.btNext.PerformClick()
@@ -76,11 +76,13 @@ Public Class FeiertageEditorTests
     <Fact>
     Public Sub ChoosingARegionReadsTheSavedFileOfTheYearInTheBox()
         ed.cbLand.Text = "D-BY  Bayern"
-        ed.btStore.PerformClick()
-        JahrEintippen("2029")
-        ' 2028 is the year the editor opened with, so typing it loads nothing; the region box then reads its file.
+        JahrEintippen("2027")
+        ' 2028 is the year the editor opened with; typing it back still loads that year.
         JahrEintippen("2028")
-        Assert.Equal("01.01.2029", ed.lblD1.Text)
+        Assert.Equal({"01.01.2028", "06.01.2028", "Heilige Drei Könige"}, {ed.lblD1.Text, ed.lblD6.Text, ed.lblF6.Text})
+        ed.btStore.PerformClick()
+        Assert.Equal("06.01.2028|Heilige Drei Könige|", File.ReadAllLines(Path.Combine(sOrdner, "Feiertage2028.fda"))(6))
+        ed.btNext.PerformClick()
         ed.cbLand.Text = "D-SH  Schleswig-Holstein"
         Assert.Equal({"Januar", "01.01.2028", "Heilige Drei Könige"}, {ed.lblMonat.Text, ed.lblD1.Text, ed.lblF6.Text})
     End Sub
