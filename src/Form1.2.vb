@@ -333,7 +333,7 @@ L0:
         iJahr = 0
         ' The wrap is detected from the label text, so the label must hold exactly "Januar". Edge
         ' case: stepping back from Januar 1583 gives 1582, which the floor raises again, so
-        ' Dezember 1583 is shown.
+        ' Januar 1583 stays.
         If LblMonat.Text = "Januar" Then
             'Monat zurücksetzen
             LblMonat.Text = "Dezember"
@@ -342,6 +342,7 @@ L0:
             If iJahr < 1583 Then 'Jahr kann nicht kleiner als 1583 werden.
                 iJahr = 1583 ' Notfalls auf 1583 zurücksetzen
                 LblJahr.Text = "1583"
+                LblMonat.Text = "Januar"
             End If
             iMonat = Monat2N(LblMonat.Text)  'ermittelt die Monatsnummer zu LblMonat.Text
         Else
@@ -586,6 +587,7 @@ L0:
             If iJahr1 < 1583 Then 'Jahr kann nicht kleiner als 1583 werden.
                 iJahr1 = 1583 ' Notfalls auf 1583 zurücksetzen
                 LblJahr1.Text = "1583"
+                LblMonat1.Text = "Januar"
             End If
             iMonat1 = Monat2N(LblMonat1.Text)  'ermittelt die Monatsnummer zu LblMonat1.Text
         Else

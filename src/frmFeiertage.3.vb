@@ -187,7 +187,8 @@ Partial Public Class frmFeiertage
 	''' </summary>
 	Private Sub cbLand_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbLand.TextChanged
 		' Any failure, such as a non-numeric year or a malformed file line, jumps to L0 and skips
-		' the rest, leaving arrFeier as far as it got.
+		' the rest, leaving arrFeier as far as it got; L0 closes a file that is still open.
+		Dim mySR As System.IO.StreamReader = Nothing
 		On Error GoTo L0
 		If cbLand.Text = sLand Then Exit Sub
 		If CDbl(YearTextBox.Text) >= 1990 And CDbl(YearTextBox.Text) <= 2100 Then
@@ -224,7 +225,6 @@ Partial Public Class frmFeiertage
 			End If
 			Dim iAnfangPos As Integer
 			Dim iEndPos As Integer
-			Dim mySR As System.IO.StreamReader
 			If System.IO.File.Exists(sPfad & "\" & "Feiertage" & YearTextBox.Text & ".fda") Then
 				If System.DateTime.IsLeapYear(CInt(YearTextBox.Text)) Then
 					iL = 366
@@ -261,12 +261,14 @@ Partial Public Class frmFeiertage
 		FeiertageEintragenBei_frmFeiertage(1, CInt(YearTextBox.Text))
 		lblMonat.Text = "Januar"
 L0: 
+		If mySR IsNot Nothing Then mySR.Close()
 	End Sub
 	
 	''' <summary>
 	''' Same loading as cbLand_TextChanged, started by the year box.
 	''' </summary>
 	Private Sub txtJahr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YearTextBox.TextChanged
+		Dim mySR As System.IO.StreamReader = Nothing
 		On Error GoTo L0
 		' The text is compared as a number with iJahr. An empty box fails that conversion and
 		' jumps to L0, and partial input such as "20" fails the range check, so only a complete
@@ -300,7 +302,6 @@ L0:
 			End If
 			Dim iAnfangPos As Integer
 			Dim iEndPos As Integer
-			Dim mySR As System.IO.StreamReader
 			If System.IO.File.Exists(sPfad & "\" & "Feiertage" & YearTextBox.Text & ".fda") Then
 				If System.DateTime.IsLeapYear(CInt(YearTextBox.Text)) Then
 					iL = 366
@@ -345,6 +346,7 @@ L0:
 		FeiertageEintragenBei_frmFeiertage(1, CInt(YearTextBox.Text))
 		lblMonat.Text = "Januar"
 L0: 
+		If mySR IsNot Nothing Then mySR.Close()
 	End Sub
 	
 	''' <summary>

@@ -36,4 +36,10 @@ Public Class FeiertagTests
         ed.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub DayOfAMonthIsThatDateInCommonAndLeapYears()
+        Assert.Equal(New Date(2025, 3, 5), TagNrToDatum(5, 2025, 3))
+        Assert.Equal(New Date(2024, 3, 5), TagNrToDatum(5, 2024, 3))
+    End Sub
+
 End Class

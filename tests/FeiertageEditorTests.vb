@@ -81,10 +81,16 @@ Public Class FeiertageEditorTests
         JahrEintippen("2028")
         Assert.Equal({"01.01.2028", "06.01.2028", "Heilige Drei Könige"}, {ed.lblD1.Text, ed.lblD6.Text, ed.lblF6.Text})
         ed.btStore.PerformClick()
-        Assert.Equal("06.01.2028|Heilige Drei Könige|", File.ReadAllLines(Path.Combine(sOrdner, "Feiertage2028.fda"))(6))
-        ed.btNext.PerformClick()
+        Dim sDatei = Path.Combine(sOrdner, "Feiertage2028.fda")
+        Dim zeilen = File.ReadAllLines(sDatei)
+        Assert.Equal("06.01.2028|Heilige Drei Könige|", zeilen(6))
+        Tippe(ed.HolidayBox28, "x")
+        Assert.Equal(1, Antworte(DialogResult.No, Sub() ed.btNext.PerformClick()))
+        ' The file as an earlier save left it, unlike the table in the editor.
+        zeilen(6) = "06.01.2028|Dreikönigstag|J"
+        File.WriteAllLines(sDatei, zeilen)
         ed.cbLand.Text = "D-SH  Schleswig-Holstein"
-        Assert.Equal({"Januar", "01.01.2028", "Heilige Drei Könige"}, {ed.lblMonat.Text, ed.lblD1.Text, ed.lblF6.Text})
+        Assert.Equal({"Januar", "01.01.2028", "Dreikönigstag", "J"}, {ed.lblMonat.Text, ed.lblD1.Text, ed.lblF6.Text, ed.lblA6.Text})
     End Sub
 
     <Fact>

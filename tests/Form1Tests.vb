@@ -97,7 +97,7 @@ Public Class Form1Tests
         Assert.Equal("1583", f.LblJahr1.Text)
         Gehe(f, True, 1, 1583)
         Klick(f.MonthBackLabel)
-        Assert.Equal({"Dezember", "1583"}, {f.LblMonat1.Text, f.LblJahr1.Text})
+        Assert.Equal({"Januar", "1583"}, {f.LblMonat1.Text, f.LblJahr1.Text})
         Assert.Equal({N2Monat(Now.Month), CStr(Now.Year)}, {f.LblMonat.Text, f.LblJahr.Text})
     End Sub
 
