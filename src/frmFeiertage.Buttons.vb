@@ -5,51 +5,51 @@ Partial Public Class frmFeiertage
     ''' Any character typed into a field marks the month as changed. "|" becomes "/" because "|"
     ''' separates the fields in the saved file.
     ''' </summary>
-    Private Sub lblF20_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox20.KeyPress
+    Private Sub lblF20_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF20.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF21_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox21.KeyPress
+    Private Sub lblF21_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF21.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF22_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox22.KeyPress
+    Private Sub lblF22_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF22.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF23_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox23.KeyPress
+    Private Sub lblF23_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF23.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF24_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox24.KeyPress
+    Private Sub lblF24_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF24.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF25_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox25.KeyPress
+    Private Sub lblF25_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF25.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF26_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox26.KeyPress
+    Private Sub lblF26_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF26.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF27_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox27.KeyPress
+    Private Sub lblF27_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF27.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF28_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox28.KeyPress
+    Private Sub lblF28_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF28.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF29_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox29.KeyPress
+    Private Sub lblF29_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF29.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF30_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox30.KeyPress
+    Private Sub lblF30_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF30.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub
-    Private Sub lblF31_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HolidayBox31.KeyPress
+    Private Sub lblF31_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles lblF31.KeyPress
         bolChangedF = True
         If e.KeyChar = "|" Then e.KeyChar = "/"
     End Sub

@@ -21,48 +21,48 @@ Partial Class frmFeiertage
         Me.btBack = New System.Windows.Forms.Button()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.ColorDialog1 = New System.Windows.Forms.ColorDialog()
-        Me.NoteBox31 = New System.Windows.Forms.TextBox()
-        Me.DateBox31 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox31 = New System.Windows.Forms.TextBox()
-        Me.NoteBox30 = New System.Windows.Forms.TextBox()
-        Me.DateBox30 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox30 = New System.Windows.Forms.TextBox()
-        Me.NoteBox29 = New System.Windows.Forms.TextBox()
-        Me.DateBox29 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox29 = New System.Windows.Forms.TextBox()
-        Me.NoteBox28 = New System.Windows.Forms.TextBox()
-        Me.DateBox28 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox28 = New System.Windows.Forms.TextBox()
-        Me.NoteBox27 = New System.Windows.Forms.TextBox()
-        Me.DateBox27 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox27 = New System.Windows.Forms.TextBox()
-        Me.NoteBox26 = New System.Windows.Forms.TextBox()
-        Me.DateBox26 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox26 = New System.Windows.Forms.TextBox()
-        Me.NoteBox25 = New System.Windows.Forms.TextBox()
-        Me.DateBox25 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox25 = New System.Windows.Forms.TextBox()
-        Me.NoteBox24 = New System.Windows.Forms.TextBox()
-        Me.DateBox24 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox24 = New System.Windows.Forms.TextBox()
-        Me.NoteBox23 = New System.Windows.Forms.TextBox()
-        Me.DateBox23 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox23 = New System.Windows.Forms.TextBox()
-        Me.NoteBox22 = New System.Windows.Forms.TextBox()
-        Me.DateBox22 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox22 = New System.Windows.Forms.TextBox()
-        Me.NoteBox21 = New System.Windows.Forms.TextBox()
-        Me.DateBox21 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox21 = New System.Windows.Forms.TextBox()
-        Me.NoteBox20 = New System.Windows.Forms.TextBox()
-        Me.DateBox20 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox20 = New System.Windows.Forms.TextBox()
-        Me.NoteBox19 = New System.Windows.Forms.TextBox()
-        Me.DateBox19 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox19 = New System.Windows.Forms.TextBox()
-        Me.NoteBox18 = New System.Windows.Forms.TextBox()
-        Me.DateBox18 = New System.Windows.Forms.TextBox()
-        Me.HolidayBox18 = New System.Windows.Forms.TextBox()
+        Me.lblA31 = New System.Windows.Forms.TextBox()
+        Me.lblD31 = New System.Windows.Forms.TextBox()
+        Me.lblF31 = New System.Windows.Forms.TextBox()
+        Me.lblA30 = New System.Windows.Forms.TextBox()
+        Me.lblD30 = New System.Windows.Forms.TextBox()
+        Me.lblF30 = New System.Windows.Forms.TextBox()
+        Me.lblA29 = New System.Windows.Forms.TextBox()
+        Me.lblD29 = New System.Windows.Forms.TextBox()
+        Me.lblF29 = New System.Windows.Forms.TextBox()
+        Me.lblA28 = New System.Windows.Forms.TextBox()
+        Me.lblD28 = New System.Windows.Forms.TextBox()
+        Me.lblF28 = New System.Windows.Forms.TextBox()
+        Me.lblA27 = New System.Windows.Forms.TextBox()
+        Me.lblD27 = New System.Windows.Forms.TextBox()
+        Me.lblF27 = New System.Windows.Forms.TextBox()
+        Me.lblA26 = New System.Windows.Forms.TextBox()
+        Me.lblD26 = New System.Windows.Forms.TextBox()
+        Me.lblF26 = New System.Windows.Forms.TextBox()
+        Me.lblA25 = New System.Windows.Forms.TextBox()
+        Me.lblD25 = New System.Windows.Forms.TextBox()
+        Me.lblF25 = New System.Windows.Forms.TextBox()
+        Me.lblA24 = New System.Windows.Forms.TextBox()
+        Me.lblD24 = New System.Windows.Forms.TextBox()
+        Me.lblF24 = New System.Windows.Forms.TextBox()
+        Me.lblA23 = New System.Windows.Forms.TextBox()
+        Me.lblD23 = New System.Windows.Forms.TextBox()
+        Me.lblF23 = New System.Windows.Forms.TextBox()
+        Me.lblA22 = New System.Windows.Forms.TextBox()
+        Me.lblD22 = New System.Windows.Forms.TextBox()
+        Me.lblF22 = New System.Windows.Forms.TextBox()
+        Me.lblA21 = New System.Windows.Forms.TextBox()
+        Me.lblD21 = New System.Windows.Forms.TextBox()
+        Me.lblF21 = New System.Windows.Forms.TextBox()
+        Me.lblA20 = New System.Windows.Forms.TextBox()
+        Me.lblD20 = New System.Windows.Forms.TextBox()
+        Me.lblF20 = New System.Windows.Forms.TextBox()
+        Me.lblA19 = New System.Windows.Forms.TextBox()
+        Me.lblD19 = New System.Windows.Forms.TextBox()
+        Me.lblF19 = New System.Windows.Forms.TextBox()
+        Me.lblA18 = New System.Windows.Forms.TextBox()
+        Me.lblD18 = New System.Windows.Forms.TextBox()
+        Me.lblF18 = New System.Windows.Forms.TextBox()
         Me.lblA17 = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.lblD17 = New System.Windows.Forms.TextBox()
@@ -254,369 +254,369 @@ Partial Class frmFeiertage
         Me.Label5.Text = "Feiertage für das Jahr:"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'NoteBox31
-        '
-        Me.NoteBox31.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox31.Location = New System.Drawing.Point(995, 397)
-        Me.NoteBox31.Name = "NoteBox31"
-        Me.NoteBox31.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox31.TabIndex = 1158
-        Me.NoteBox31.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox31
-        '
-        Me.DateBox31.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox31.Location = New System.Drawing.Point(765, 397)
-        Me.DateBox31.Name = "DateBox31"
-        Me.DateBox31.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox31.TabIndex = 1157
-        Me.DateBox31.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox31
-        '
-        Me.HolidayBox31.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox31.Location = New System.Drawing.Point(837, 397)
-        Me.HolidayBox31.Name = "HolidayBox31"
-        Me.HolidayBox31.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox31.TabIndex = 1156
-        '
-        'NoteBox30
-        '
-        Me.NoteBox30.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox30.Location = New System.Drawing.Point(995, 376)
-        Me.NoteBox30.Name = "NoteBox30"
-        Me.NoteBox30.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox30.TabIndex = 1155
-        Me.NoteBox30.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox30
-        '
-        Me.DateBox30.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox30.Location = New System.Drawing.Point(765, 376)
-        Me.DateBox30.Name = "DateBox30"
-        Me.DateBox30.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox30.TabIndex = 1154
-        Me.DateBox30.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox30
-        '
-        Me.HolidayBox30.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox30.Location = New System.Drawing.Point(837, 376)
-        Me.HolidayBox30.Name = "HolidayBox30"
-        Me.HolidayBox30.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox30.TabIndex = 1153
-        '
-        'NoteBox29
-        '
-        Me.NoteBox29.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox29.Location = New System.Drawing.Point(995, 355)
-        Me.NoteBox29.Name = "NoteBox29"
-        Me.NoteBox29.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox29.TabIndex = 1152
-        Me.NoteBox29.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox29
-        '
-        Me.DateBox29.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox29.Location = New System.Drawing.Point(765, 355)
-        Me.DateBox29.Name = "DateBox29"
-        Me.DateBox29.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox29.TabIndex = 1151
-        Me.DateBox29.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox29
-        '
-        Me.HolidayBox29.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox29.Location = New System.Drawing.Point(837, 355)
-        Me.HolidayBox29.Name = "HolidayBox29"
-        Me.HolidayBox29.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox29.TabIndex = 1150
-        '
-        'NoteBox28
-        '
-        Me.NoteBox28.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox28.Location = New System.Drawing.Point(995, 334)
-        Me.NoteBox28.Name = "NoteBox28"
-        Me.NoteBox28.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox28.TabIndex = 1149
-        Me.NoteBox28.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox28
-        '
-        Me.DateBox28.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox28.Location = New System.Drawing.Point(765, 334)
-        Me.DateBox28.Name = "DateBox28"
-        Me.DateBox28.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox28.TabIndex = 1148
-        Me.DateBox28.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox28
-        '
-        Me.HolidayBox28.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox28.Location = New System.Drawing.Point(837, 334)
-        Me.HolidayBox28.Name = "HolidayBox28"
-        Me.HolidayBox28.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox28.TabIndex = 1147
-        '
-        'NoteBox27
-        '
-        Me.NoteBox27.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox27.Location = New System.Drawing.Point(995, 313)
-        Me.NoteBox27.Name = "NoteBox27"
-        Me.NoteBox27.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox27.TabIndex = 1146
-        Me.NoteBox27.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox27
-        '
-        Me.DateBox27.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox27.Location = New System.Drawing.Point(765, 313)
-        Me.DateBox27.Name = "DateBox27"
-        Me.DateBox27.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox27.TabIndex = 1145
-        Me.DateBox27.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox27
-        '
-        Me.HolidayBox27.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox27.Location = New System.Drawing.Point(837, 313)
-        Me.HolidayBox27.Name = "HolidayBox27"
-        Me.HolidayBox27.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox27.TabIndex = 1144
-        '
-        'NoteBox26
-        '
-        Me.NoteBox26.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox26.Location = New System.Drawing.Point(995, 292)
-        Me.NoteBox26.Name = "NoteBox26"
-        Me.NoteBox26.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox26.TabIndex = 1143
-        Me.NoteBox26.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox26
-        '
-        Me.DateBox26.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox26.Location = New System.Drawing.Point(765, 292)
-        Me.DateBox26.Name = "DateBox26"
-        Me.DateBox26.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox26.TabIndex = 1142
-        Me.DateBox26.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox26
-        '
-        Me.HolidayBox26.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox26.Location = New System.Drawing.Point(837, 292)
-        Me.HolidayBox26.Name = "HolidayBox26"
-        Me.HolidayBox26.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox26.TabIndex = 1141
-        '
-        'NoteBox25
-        '
-        Me.NoteBox25.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox25.Location = New System.Drawing.Point(995, 271)
-        Me.NoteBox25.Name = "NoteBox25"
-        Me.NoteBox25.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox25.TabIndex = 1140
-        Me.NoteBox25.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox25
-        '
-        Me.DateBox25.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox25.Location = New System.Drawing.Point(765, 271)
-        Me.DateBox25.Name = "DateBox25"
-        Me.DateBox25.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox25.TabIndex = 1139
-        Me.DateBox25.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox25
-        '
-        Me.HolidayBox25.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox25.Location = New System.Drawing.Point(837, 271)
-        Me.HolidayBox25.Name = "HolidayBox25"
-        Me.HolidayBox25.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox25.TabIndex = 1138
-        '
-        'NoteBox24
-        '
-        Me.NoteBox24.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox24.Location = New System.Drawing.Point(995, 250)
-        Me.NoteBox24.Name = "NoteBox24"
-        Me.NoteBox24.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox24.TabIndex = 1137
-        Me.NoteBox24.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox24
-        '
-        Me.DateBox24.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox24.Location = New System.Drawing.Point(765, 250)
-        Me.DateBox24.Name = "DateBox24"
-        Me.DateBox24.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox24.TabIndex = 1136
-        Me.DateBox24.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox24
-        '
-        Me.HolidayBox24.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox24.Location = New System.Drawing.Point(837, 250)
-        Me.HolidayBox24.Name = "HolidayBox24"
-        Me.HolidayBox24.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox24.TabIndex = 1135
-        '
-        'NoteBox23
-        '
-        Me.NoteBox23.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox23.Location = New System.Drawing.Point(995, 229)
-        Me.NoteBox23.Name = "NoteBox23"
-        Me.NoteBox23.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox23.TabIndex = 1134
-        Me.NoteBox23.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox23
-        '
-        Me.DateBox23.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox23.Location = New System.Drawing.Point(765, 229)
-        Me.DateBox23.Name = "DateBox23"
-        Me.DateBox23.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox23.TabIndex = 1133
-        Me.DateBox23.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox23
-        '
-        Me.HolidayBox23.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox23.Location = New System.Drawing.Point(837, 229)
-        Me.HolidayBox23.Name = "HolidayBox23"
-        Me.HolidayBox23.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox23.TabIndex = 1132
-        '
-        'NoteBox22
-        '
-        Me.NoteBox22.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox22.Location = New System.Drawing.Point(995, 208)
-        Me.NoteBox22.Name = "NoteBox22"
-        Me.NoteBox22.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox22.TabIndex = 1131
-        Me.NoteBox22.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox22
-        '
-        Me.DateBox22.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox22.Location = New System.Drawing.Point(765, 208)
-        Me.DateBox22.Name = "DateBox22"
-        Me.DateBox22.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox22.TabIndex = 1130
-        Me.DateBox22.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox22
-        '
-        Me.HolidayBox22.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox22.Location = New System.Drawing.Point(837, 208)
-        Me.HolidayBox22.Name = "HolidayBox22"
-        Me.HolidayBox22.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox22.TabIndex = 1129
-        '
-        'NoteBox21
-        '
-        Me.NoteBox21.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox21.Location = New System.Drawing.Point(995, 187)
-        Me.NoteBox21.Name = "NoteBox21"
-        Me.NoteBox21.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox21.TabIndex = 1128
-        Me.NoteBox21.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox21
-        '
-        Me.DateBox21.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox21.Location = New System.Drawing.Point(765, 187)
-        Me.DateBox21.Name = "DateBox21"
-        Me.DateBox21.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox21.TabIndex = 1127
-        Me.DateBox21.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox21
-        '
-        Me.HolidayBox21.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox21.Location = New System.Drawing.Point(837, 187)
-        Me.HolidayBox21.Name = "HolidayBox21"
-        Me.HolidayBox21.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox21.TabIndex = 1126
-        '
-        'NoteBox20
-        '
-        Me.NoteBox20.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox20.Location = New System.Drawing.Point(995, 166)
-        Me.NoteBox20.Name = "NoteBox20"
-        Me.NoteBox20.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox20.TabIndex = 1125
-        Me.NoteBox20.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox20
-        '
-        Me.DateBox20.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox20.Location = New System.Drawing.Point(765, 166)
-        Me.DateBox20.Name = "DateBox20"
-        Me.DateBox20.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox20.TabIndex = 1124
-        Me.DateBox20.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox20
-        '
-        Me.HolidayBox20.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox20.Location = New System.Drawing.Point(837, 166)
-        Me.HolidayBox20.Name = "HolidayBox20"
-        Me.HolidayBox20.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox20.TabIndex = 1123
-        '
-        'NoteBox19
-        '
-        Me.NoteBox19.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox19.Location = New System.Drawing.Point(995, 145)
-        Me.NoteBox19.Name = "NoteBox19"
-        Me.NoteBox19.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox19.TabIndex = 1122
-        Me.NoteBox19.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox19
-        '
-        Me.DateBox19.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox19.Location = New System.Drawing.Point(765, 145)
-        Me.DateBox19.Name = "DateBox19"
-        Me.DateBox19.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox19.TabIndex = 1121
-        Me.DateBox19.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox19
-        '
-        Me.HolidayBox19.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox19.Location = New System.Drawing.Point(837, 145)
-        Me.HolidayBox19.Name = "HolidayBox19"
-        Me.HolidayBox19.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox19.TabIndex = 1120
-        '
-        'NoteBox18
-        '
-        Me.NoteBox18.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoteBox18.Location = New System.Drawing.Point(995, 124)
-        Me.NoteBox18.Name = "NoteBox18"
-        Me.NoteBox18.Size = New System.Drawing.Size(37, 22)
-        Me.NoteBox18.TabIndex = 1119
-        Me.NoteBox18.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'DateBox18
-        '
-        Me.DateBox18.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DateBox18.Location = New System.Drawing.Point(765, 124)
-        Me.DateBox18.Name = "DateBox18"
-        Me.DateBox18.Size = New System.Drawing.Size(73, 22)
-        Me.DateBox18.TabIndex = 1118
-        Me.DateBox18.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        '
-        'HolidayBox18
-        '
-        Me.HolidayBox18.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HolidayBox18.Location = New System.Drawing.Point(837, 124)
-        Me.HolidayBox18.Name = "HolidayBox18"
-        Me.HolidayBox18.Size = New System.Drawing.Size(159, 22)
-        Me.HolidayBox18.TabIndex = 1117
+        'lblA31
+        '
+        Me.lblA31.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA31.Location = New System.Drawing.Point(995, 397)
+        Me.lblA31.Name = "lblA31"
+        Me.lblA31.Size = New System.Drawing.Size(37, 22)
+        Me.lblA31.TabIndex = 1158
+        Me.lblA31.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD31
+        '
+        Me.lblD31.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD31.Location = New System.Drawing.Point(765, 397)
+        Me.lblD31.Name = "lblD31"
+        Me.lblD31.Size = New System.Drawing.Size(73, 22)
+        Me.lblD31.TabIndex = 1157
+        Me.lblD31.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF31
+        '
+        Me.lblF31.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF31.Location = New System.Drawing.Point(837, 397)
+        Me.lblF31.Name = "lblF31"
+        Me.lblF31.Size = New System.Drawing.Size(159, 22)
+        Me.lblF31.TabIndex = 1156
+        '
+        'lblA30
+        '
+        Me.lblA30.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA30.Location = New System.Drawing.Point(995, 376)
+        Me.lblA30.Name = "lblA30"
+        Me.lblA30.Size = New System.Drawing.Size(37, 22)
+        Me.lblA30.TabIndex = 1155
+        Me.lblA30.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD30
+        '
+        Me.lblD30.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD30.Location = New System.Drawing.Point(765, 376)
+        Me.lblD30.Name = "lblD30"
+        Me.lblD30.Size = New System.Drawing.Size(73, 22)
+        Me.lblD30.TabIndex = 1154
+        Me.lblD30.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF30
+        '
+        Me.lblF30.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF30.Location = New System.Drawing.Point(837, 376)
+        Me.lblF30.Name = "lblF30"
+        Me.lblF30.Size = New System.Drawing.Size(159, 22)
+        Me.lblF30.TabIndex = 1153
+        '
+        'lblA29
+        '
+        Me.lblA29.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA29.Location = New System.Drawing.Point(995, 355)
+        Me.lblA29.Name = "lblA29"
+        Me.lblA29.Size = New System.Drawing.Size(37, 22)
+        Me.lblA29.TabIndex = 1152
+        Me.lblA29.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD29
+        '
+        Me.lblD29.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD29.Location = New System.Drawing.Point(765, 355)
+        Me.lblD29.Name = "lblD29"
+        Me.lblD29.Size = New System.Drawing.Size(73, 22)
+        Me.lblD29.TabIndex = 1151
+        Me.lblD29.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF29
+        '
+        Me.lblF29.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF29.Location = New System.Drawing.Point(837, 355)
+        Me.lblF29.Name = "lblF29"
+        Me.lblF29.Size = New System.Drawing.Size(159, 22)
+        Me.lblF29.TabIndex = 1150
+        '
+        'lblA28
+        '
+        Me.lblA28.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA28.Location = New System.Drawing.Point(995, 334)
+        Me.lblA28.Name = "lblA28"
+        Me.lblA28.Size = New System.Drawing.Size(37, 22)
+        Me.lblA28.TabIndex = 1149
+        Me.lblA28.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD28
+        '
+        Me.lblD28.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD28.Location = New System.Drawing.Point(765, 334)
+        Me.lblD28.Name = "lblD28"
+        Me.lblD28.Size = New System.Drawing.Size(73, 22)
+        Me.lblD28.TabIndex = 1148
+        Me.lblD28.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF28
+        '
+        Me.lblF28.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF28.Location = New System.Drawing.Point(837, 334)
+        Me.lblF28.Name = "lblF28"
+        Me.lblF28.Size = New System.Drawing.Size(159, 22)
+        Me.lblF28.TabIndex = 1147
+        '
+        'lblA27
+        '
+        Me.lblA27.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA27.Location = New System.Drawing.Point(995, 313)
+        Me.lblA27.Name = "lblA27"
+        Me.lblA27.Size = New System.Drawing.Size(37, 22)
+        Me.lblA27.TabIndex = 1146
+        Me.lblA27.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD27
+        '
+        Me.lblD27.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD27.Location = New System.Drawing.Point(765, 313)
+        Me.lblD27.Name = "lblD27"
+        Me.lblD27.Size = New System.Drawing.Size(73, 22)
+        Me.lblD27.TabIndex = 1145
+        Me.lblD27.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF27
+        '
+        Me.lblF27.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF27.Location = New System.Drawing.Point(837, 313)
+        Me.lblF27.Name = "lblF27"
+        Me.lblF27.Size = New System.Drawing.Size(159, 22)
+        Me.lblF27.TabIndex = 1144
+        '
+        'lblA26
+        '
+        Me.lblA26.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA26.Location = New System.Drawing.Point(995, 292)
+        Me.lblA26.Name = "lblA26"
+        Me.lblA26.Size = New System.Drawing.Size(37, 22)
+        Me.lblA26.TabIndex = 1143
+        Me.lblA26.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD26
+        '
+        Me.lblD26.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD26.Location = New System.Drawing.Point(765, 292)
+        Me.lblD26.Name = "lblD26"
+        Me.lblD26.Size = New System.Drawing.Size(73, 22)
+        Me.lblD26.TabIndex = 1142
+        Me.lblD26.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF26
+        '
+        Me.lblF26.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF26.Location = New System.Drawing.Point(837, 292)
+        Me.lblF26.Name = "lblF26"
+        Me.lblF26.Size = New System.Drawing.Size(159, 22)
+        Me.lblF26.TabIndex = 1141
+        '
+        'lblA25
+        '
+        Me.lblA25.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA25.Location = New System.Drawing.Point(995, 271)
+        Me.lblA25.Name = "lblA25"
+        Me.lblA25.Size = New System.Drawing.Size(37, 22)
+        Me.lblA25.TabIndex = 1140
+        Me.lblA25.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD25
+        '
+        Me.lblD25.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD25.Location = New System.Drawing.Point(765, 271)
+        Me.lblD25.Name = "lblD25"
+        Me.lblD25.Size = New System.Drawing.Size(73, 22)
+        Me.lblD25.TabIndex = 1139
+        Me.lblD25.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF25
+        '
+        Me.lblF25.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF25.Location = New System.Drawing.Point(837, 271)
+        Me.lblF25.Name = "lblF25"
+        Me.lblF25.Size = New System.Drawing.Size(159, 22)
+        Me.lblF25.TabIndex = 1138
+        '
+        'lblA24
+        '
+        Me.lblA24.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA24.Location = New System.Drawing.Point(995, 250)
+        Me.lblA24.Name = "lblA24"
+        Me.lblA24.Size = New System.Drawing.Size(37, 22)
+        Me.lblA24.TabIndex = 1137
+        Me.lblA24.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD24
+        '
+        Me.lblD24.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD24.Location = New System.Drawing.Point(765, 250)
+        Me.lblD24.Name = "lblD24"
+        Me.lblD24.Size = New System.Drawing.Size(73, 22)
+        Me.lblD24.TabIndex = 1136
+        Me.lblD24.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF24
+        '
+        Me.lblF24.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF24.Location = New System.Drawing.Point(837, 250)
+        Me.lblF24.Name = "lblF24"
+        Me.lblF24.Size = New System.Drawing.Size(159, 22)
+        Me.lblF24.TabIndex = 1135
+        '
+        'lblA23
+        '
+        Me.lblA23.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA23.Location = New System.Drawing.Point(995, 229)
+        Me.lblA23.Name = "lblA23"
+        Me.lblA23.Size = New System.Drawing.Size(37, 22)
+        Me.lblA23.TabIndex = 1134
+        Me.lblA23.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD23
+        '
+        Me.lblD23.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD23.Location = New System.Drawing.Point(765, 229)
+        Me.lblD23.Name = "lblD23"
+        Me.lblD23.Size = New System.Drawing.Size(73, 22)
+        Me.lblD23.TabIndex = 1133
+        Me.lblD23.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF23
+        '
+        Me.lblF23.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF23.Location = New System.Drawing.Point(837, 229)
+        Me.lblF23.Name = "lblF23"
+        Me.lblF23.Size = New System.Drawing.Size(159, 22)
+        Me.lblF23.TabIndex = 1132
+        '
+        'lblA22
+        '
+        Me.lblA22.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA22.Location = New System.Drawing.Point(995, 208)
+        Me.lblA22.Name = "lblA22"
+        Me.lblA22.Size = New System.Drawing.Size(37, 22)
+        Me.lblA22.TabIndex = 1131
+        Me.lblA22.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD22
+        '
+        Me.lblD22.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD22.Location = New System.Drawing.Point(765, 208)
+        Me.lblD22.Name = "lblD22"
+        Me.lblD22.Size = New System.Drawing.Size(73, 22)
+        Me.lblD22.TabIndex = 1130
+        Me.lblD22.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF22
+        '
+        Me.lblF22.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF22.Location = New System.Drawing.Point(837, 208)
+        Me.lblF22.Name = "lblF22"
+        Me.lblF22.Size = New System.Drawing.Size(159, 22)
+        Me.lblF22.TabIndex = 1129
+        '
+        'lblA21
+        '
+        Me.lblA21.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA21.Location = New System.Drawing.Point(995, 187)
+        Me.lblA21.Name = "lblA21"
+        Me.lblA21.Size = New System.Drawing.Size(37, 22)
+        Me.lblA21.TabIndex = 1128
+        Me.lblA21.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD21
+        '
+        Me.lblD21.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD21.Location = New System.Drawing.Point(765, 187)
+        Me.lblD21.Name = "lblD21"
+        Me.lblD21.Size = New System.Drawing.Size(73, 22)
+        Me.lblD21.TabIndex = 1127
+        Me.lblD21.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF21
+        '
+        Me.lblF21.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF21.Location = New System.Drawing.Point(837, 187)
+        Me.lblF21.Name = "lblF21"
+        Me.lblF21.Size = New System.Drawing.Size(159, 22)
+        Me.lblF21.TabIndex = 1126
+        '
+        'lblA20
+        '
+        Me.lblA20.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA20.Location = New System.Drawing.Point(995, 166)
+        Me.lblA20.Name = "lblA20"
+        Me.lblA20.Size = New System.Drawing.Size(37, 22)
+        Me.lblA20.TabIndex = 1125
+        Me.lblA20.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD20
+        '
+        Me.lblD20.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD20.Location = New System.Drawing.Point(765, 166)
+        Me.lblD20.Name = "lblD20"
+        Me.lblD20.Size = New System.Drawing.Size(73, 22)
+        Me.lblD20.TabIndex = 1124
+        Me.lblD20.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF20
+        '
+        Me.lblF20.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF20.Location = New System.Drawing.Point(837, 166)
+        Me.lblF20.Name = "lblF20"
+        Me.lblF20.Size = New System.Drawing.Size(159, 22)
+        Me.lblF20.TabIndex = 1123
+        '
+        'lblA19
+        '
+        Me.lblA19.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA19.Location = New System.Drawing.Point(995, 145)
+        Me.lblA19.Name = "lblA19"
+        Me.lblA19.Size = New System.Drawing.Size(37, 22)
+        Me.lblA19.TabIndex = 1122
+        Me.lblA19.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD19
+        '
+        Me.lblD19.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD19.Location = New System.Drawing.Point(765, 145)
+        Me.lblD19.Name = "lblD19"
+        Me.lblD19.Size = New System.Drawing.Size(73, 22)
+        Me.lblD19.TabIndex = 1121
+        Me.lblD19.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF19
+        '
+        Me.lblF19.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF19.Location = New System.Drawing.Point(837, 145)
+        Me.lblF19.Name = "lblF19"
+        Me.lblF19.Size = New System.Drawing.Size(159, 22)
+        Me.lblF19.TabIndex = 1120
+        '
+        'lblA18
+        '
+        Me.lblA18.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA18.Location = New System.Drawing.Point(995, 124)
+        Me.lblA18.Name = "lblA18"
+        Me.lblA18.Size = New System.Drawing.Size(37, 22)
+        Me.lblA18.TabIndex = 1119
+        Me.lblA18.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblD18
+        '
+        Me.lblD18.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblD18.Location = New System.Drawing.Point(765, 124)
+        Me.lblD18.Name = "lblD18"
+        Me.lblD18.Size = New System.Drawing.Size(73, 22)
+        Me.lblD18.TabIndex = 1118
+        Me.lblD18.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'lblF18
+        '
+        Me.lblF18.Font = New System.Drawing.Font("Arial Narrow", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblF18.Location = New System.Drawing.Point(837, 124)
+        Me.lblF18.Name = "lblF18"
+        Me.lblF18.Size = New System.Drawing.Size(159, 22)
+        Me.lblF18.TabIndex = 1117
         '
         'lblA17
         '
@@ -1163,48 +1163,48 @@ Partial Class frmFeiertage
         Me.Controls.Add(Me.btNext)
         Me.Controls.Add(Me.btBack)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.NoteBox31)
-        Me.Controls.Add(Me.DateBox31)
-        Me.Controls.Add(Me.HolidayBox31)
-        Me.Controls.Add(Me.NoteBox30)
-        Me.Controls.Add(Me.DateBox30)
-        Me.Controls.Add(Me.HolidayBox30)
-        Me.Controls.Add(Me.NoteBox29)
-        Me.Controls.Add(Me.DateBox29)
-        Me.Controls.Add(Me.HolidayBox29)
-        Me.Controls.Add(Me.NoteBox28)
-        Me.Controls.Add(Me.DateBox28)
-        Me.Controls.Add(Me.HolidayBox28)
-        Me.Controls.Add(Me.NoteBox27)
-        Me.Controls.Add(Me.DateBox27)
-        Me.Controls.Add(Me.HolidayBox27)
-        Me.Controls.Add(Me.NoteBox26)
-        Me.Controls.Add(Me.DateBox26)
-        Me.Controls.Add(Me.HolidayBox26)
-        Me.Controls.Add(Me.NoteBox25)
-        Me.Controls.Add(Me.DateBox25)
-        Me.Controls.Add(Me.HolidayBox25)
-        Me.Controls.Add(Me.NoteBox24)
-        Me.Controls.Add(Me.DateBox24)
-        Me.Controls.Add(Me.HolidayBox24)
-        Me.Controls.Add(Me.NoteBox23)
-        Me.Controls.Add(Me.DateBox23)
-        Me.Controls.Add(Me.HolidayBox23)
-        Me.Controls.Add(Me.NoteBox22)
-        Me.Controls.Add(Me.DateBox22)
-        Me.Controls.Add(Me.HolidayBox22)
-        Me.Controls.Add(Me.NoteBox21)
-        Me.Controls.Add(Me.DateBox21)
-        Me.Controls.Add(Me.HolidayBox21)
-        Me.Controls.Add(Me.NoteBox20)
-        Me.Controls.Add(Me.DateBox20)
-        Me.Controls.Add(Me.HolidayBox20)
-        Me.Controls.Add(Me.NoteBox19)
-        Me.Controls.Add(Me.DateBox19)
-        Me.Controls.Add(Me.HolidayBox19)
-        Me.Controls.Add(Me.NoteBox18)
-        Me.Controls.Add(Me.DateBox18)
-        Me.Controls.Add(Me.HolidayBox18)
+        Me.Controls.Add(Me.lblA31)
+        Me.Controls.Add(Me.lblD31)
+        Me.Controls.Add(Me.lblF31)
+        Me.Controls.Add(Me.lblA30)
+        Me.Controls.Add(Me.lblD30)
+        Me.Controls.Add(Me.lblF30)
+        Me.Controls.Add(Me.lblA29)
+        Me.Controls.Add(Me.lblD29)
+        Me.Controls.Add(Me.lblF29)
+        Me.Controls.Add(Me.lblA28)
+        Me.Controls.Add(Me.lblD28)
+        Me.Controls.Add(Me.lblF28)
+        Me.Controls.Add(Me.lblA27)
+        Me.Controls.Add(Me.lblD27)
+        Me.Controls.Add(Me.lblF27)
+        Me.Controls.Add(Me.lblA26)
+        Me.Controls.Add(Me.lblD26)
+        Me.Controls.Add(Me.lblF26)
+        Me.Controls.Add(Me.lblA25)
+        Me.Controls.Add(Me.lblD25)
+        Me.Controls.Add(Me.lblF25)
+        Me.Controls.Add(Me.lblA24)
+        Me.Controls.Add(Me.lblD24)
+        Me.Controls.Add(Me.lblF24)
+        Me.Controls.Add(Me.lblA23)
+        Me.Controls.Add(Me.lblD23)
+        Me.Controls.Add(Me.lblF23)
+        Me.Controls.Add(Me.lblA22)
+        Me.Controls.Add(Me.lblD22)
+        Me.Controls.Add(Me.lblF22)
+        Me.Controls.Add(Me.lblA21)
+        Me.Controls.Add(Me.lblD21)
+        Me.Controls.Add(Me.lblF21)
+        Me.Controls.Add(Me.lblA20)
+        Me.Controls.Add(Me.lblD20)
+        Me.Controls.Add(Me.lblF20)
+        Me.Controls.Add(Me.lblA19)
+        Me.Controls.Add(Me.lblD19)
+        Me.Controls.Add(Me.lblF19)
+        Me.Controls.Add(Me.lblA18)
+        Me.Controls.Add(Me.lblD18)
+        Me.Controls.Add(Me.lblF18)
         Me.Controls.Add(Me.lblA17)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.lblD17)
@@ -1287,48 +1287,48 @@ Partial Class frmFeiertage
     Friend WithEvents btBack As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
-    Friend WithEvents NoteBox31 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox31 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox31 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox30 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox30 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox30 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox29 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox29 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox29 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox28 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox28 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox28 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox27 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox27 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox27 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox26 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox26 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox26 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox25 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox25 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox25 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox24 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox24 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox24 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox23 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox23 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox23 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox22 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox22 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox22 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox21 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox21 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox21 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox20 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox20 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox20 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox19 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox19 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox19 As System.Windows.Forms.TextBox
-    Friend WithEvents NoteBox18 As System.Windows.Forms.TextBox
-    Friend WithEvents DateBox18 As System.Windows.Forms.TextBox
-    Friend WithEvents HolidayBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA31 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD31 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF31 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA30 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD30 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF30 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA29 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD29 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF29 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA28 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD28 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF28 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA27 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD27 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF27 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA26 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD26 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF26 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA25 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD25 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF25 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA24 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD24 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF24 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA23 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD23 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF23 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA22 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD22 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF22 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA21 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD21 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF21 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA20 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD20 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF20 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA19 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD19 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF19 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA18 As System.Windows.Forms.TextBox
+    Friend WithEvents lblD18 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF18 As System.Windows.Forms.TextBox
     Friend WithEvents lblA17 As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents lblD17 As System.Windows.Forms.TextBox

@@ -2,8 +2,8 @@ Partial Public Class frmFeiertage
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Only the holiday column (lblF1 to lblF17, HolidayBox18 to HolidayBox31) is changed. Date and
-    ''' note boxes keep any "|".
+    ''' Only the holiday column (lblF1 to lblF31) is changed. Date and
+    ''' mark boxes keep any "|".
     ''' </summary>
     Private Sub StrichEntfernen()              ' ersetzt "|" durch "/" in der Ausgabetabelle
 
@@ -28,20 +28,20 @@ Partial Public Class frmFeiertage
         lblF15.Text = Replace(lblF15.Text, "|", "/")
         lblF16.Text = Replace(lblF16.Text, "|", "/")
         lblF17.Text = Replace(lblF17.Text, "|", "/")
-        HolidayBox18.Text = Replace(HolidayBox18.Text, "|", "/")
-        HolidayBox19.Text = Replace(HolidayBox19.Text, "|", "/")
-        HolidayBox20.Text = Replace(HolidayBox20.Text, "|", "/")
-        HolidayBox21.Text = Replace(HolidayBox21.Text, "|", "/")
-        HolidayBox22.Text = Replace(HolidayBox22.Text, "|", "/")
-        HolidayBox23.Text = Replace(HolidayBox23.Text, "|", "/")
-        HolidayBox24.Text = Replace(HolidayBox24.Text, "|", "/")
-        HolidayBox25.Text = Replace(HolidayBox25.Text, "|", "/")
-        HolidayBox26.Text = Replace(HolidayBox26.Text, "|", "/")
-        HolidayBox27.Text = Replace(HolidayBox27.Text, "|", "/")
-        HolidayBox28.Text = Replace(HolidayBox28.Text, "|", "/")
-        HolidayBox29.Text = Replace(HolidayBox29.Text, "|", "/")
-        HolidayBox30.Text = Replace(HolidayBox30.Text, "|", "/")
-        HolidayBox31.Text = Replace(HolidayBox31.Text, "|", "/")
+        lblF18.Text = Replace(lblF18.Text, "|", "/")
+        lblF19.Text = Replace(lblF19.Text, "|", "/")
+        lblF20.Text = Replace(lblF20.Text, "|", "/")
+        lblF21.Text = Replace(lblF21.Text, "|", "/")
+        lblF22.Text = Replace(lblF22.Text, "|", "/")
+        lblF23.Text = Replace(lblF23.Text, "|", "/")
+        lblF24.Text = Replace(lblF24.Text, "|", "/")
+        lblF25.Text = Replace(lblF25.Text, "|", "/")
+        lblF26.Text = Replace(lblF26.Text, "|", "/")
+        lblF27.Text = Replace(lblF27.Text, "|", "/")
+        lblF28.Text = Replace(lblF28.Text, "|", "/")
+        lblF29.Text = Replace(lblF29.Text, "|", "/")
+        lblF30.Text = Replace(lblF30.Text, "|", "/")
+        lblF31.Text = Replace(lblF31.Text, "|", "/")
 
         Exit Sub
 FehlerBehandlung:
@@ -72,20 +72,20 @@ FehlerBehandlung:
         lblA15.Text = ""
         lblA16.Text = ""
         lblA17.Text = ""
-        NoteBox18.Text = ""
-        NoteBox19.Text = ""
-        NoteBox20.Text = ""
-        NoteBox21.Text = ""
-        NoteBox22.Text = ""
-        NoteBox23.Text = ""
-        NoteBox24.Text = ""
-        NoteBox25.Text = ""
-        NoteBox26.Text = ""
-        NoteBox27.Text = ""
-        NoteBox28.Text = ""
-        NoteBox29.Text = ""
-        NoteBox30.Text = ""
-        NoteBox31.Text = ""
+        lblA18.Text = ""
+        lblA19.Text = ""
+        lblA20.Text = ""
+        lblA21.Text = ""
+        lblA22.Text = ""
+        lblA23.Text = ""
+        lblA24.Text = ""
+        lblA25.Text = ""
+        lblA26.Text = ""
+        lblA27.Text = ""
+        lblA28.Text = ""
+        lblA29.Text = ""
+        lblA30.Text = ""
+        lblA31.Text = ""
 
         lblF1.Text = ""
         lblF2.Text = ""
@@ -104,20 +104,20 @@ FehlerBehandlung:
         lblF15.Text = ""
         lblF16.Text = ""
         lblF17.Text = ""
-        HolidayBox18.Text = ""
-        HolidayBox19.Text = ""
-        HolidayBox20.Text = ""
-        HolidayBox21.Text = ""
-        HolidayBox22.Text = ""
-        HolidayBox23.Text = ""
-        HolidayBox24.Text = ""
-        HolidayBox25.Text = ""
-        HolidayBox26.Text = ""
-        HolidayBox27.Text = ""
-        HolidayBox28.Text = ""
-        HolidayBox29.Text = ""
-        HolidayBox30.Text = ""
-        HolidayBox31.Text = ""
+        lblF18.Text = ""
+        lblF19.Text = ""
+        lblF20.Text = ""
+        lblF21.Text = ""
+        lblF22.Text = ""
+        lblF23.Text = ""
+        lblF24.Text = ""
+        lblF25.Text = ""
+        lblF26.Text = ""
+        lblF27.Text = ""
+        lblF28.Text = ""
+        lblF29.Text = ""
+        lblF30.Text = ""
+        lblF31.Text = ""
 
         lblD1.Text = ""
         lblD2.Text = ""
@@ -136,20 +136,20 @@ FehlerBehandlung:
         lblD15.Text = ""
         lblD16.Text = ""
         lblD17.Text = ""
-        DateBox18.Text = ""
-        DateBox19.Text = ""
-        DateBox20.Text = ""
-        DateBox21.Text = ""
-        DateBox22.Text = ""
-        DateBox23.Text = ""
-        DateBox24.Text = ""
-        DateBox25.Text = ""
-        DateBox26.Text = ""
-        DateBox27.Text = ""
-        DateBox28.Text = ""
-        DateBox29.Text = ""
-        DateBox30.Text = ""
-        DateBox31.Text = ""
+        lblD18.Text = ""
+        lblD19.Text = ""
+        lblD20.Text = ""
+        lblD21.Text = ""
+        lblD22.Text = ""
+        lblD23.Text = ""
+        lblD24.Text = ""
+        lblD25.Text = ""
+        lblD26.Text = ""
+        lblD27.Text = ""
+        lblD28.Text = ""
+        lblD29.Text = ""
+        lblD30.Text = ""
+        lblD31.Text = ""
 
         Exit Sub
 FehlerBehandlung:
@@ -208,9 +208,8 @@ FehlerBehandlung:
             Case 12 And DateTime.IsLeapYear(iJ) = False : iArrayAnfang = 335
         End Select
 
-        ' Rows 1 to 17 use the lblD/lblF/lblA boxes and rows 18 to 31 use
-        ' DateBox/HolidayBox/NoteBox. arrFeier column 0 always goes to the date box, column 1 to
-        ' the holiday box and column 2 to the note box. Row n shows day n of the month.
+        ' arrFeier column 0 always goes to the date box (lblD), column 1 to
+        ' the holiday box (lblF) and column 2 to the mark box (lblA). Row n shows day n of the month.
         lblD1.Text = arrFeier(iArrayAnfang + 0, 0) : lblF1.Text = arrFeier(iArrayAnfang + 0, 1) : lblA1.Text = arrFeier(iArrayAnfang + 0, 2)
         lblD2.Text = arrFeier(iArrayAnfang + 1, 0) : lblF2.Text = arrFeier(iArrayAnfang + 1, 1) : lblA2.Text = arrFeier(iArrayAnfang + 1, 2)
         lblD3.Text = arrFeier(iArrayAnfang + 2, 0) : lblF3.Text = arrFeier(iArrayAnfang + 2, 1) : lblA3.Text = arrFeier(iArrayAnfang + 2, 2)
@@ -228,31 +227,31 @@ FehlerBehandlung:
         lblD15.Text = arrFeier(iArrayAnfang + 14, 0) : lblF15.Text = arrFeier(iArrayAnfang + 14, 1) : lblA15.Text = arrFeier(iArrayAnfang + 14, 2)
         lblD16.Text = arrFeier(iArrayAnfang + 15, 0) : lblF16.Text = arrFeier(iArrayAnfang + 15, 1) : lblA16.Text = arrFeier(iArrayAnfang + 15, 2)
         lblD17.Text = arrFeier(iArrayAnfang + 16, 0) : lblF17.Text = arrFeier(iArrayAnfang + 16, 1) : lblA17.Text = arrFeier(iArrayAnfang + 16, 2)
-        DateBox18.Text = arrFeier(iArrayAnfang + 17, 0) : HolidayBox18.Text = arrFeier(iArrayAnfang + 17, 1) : NoteBox18.Text = arrFeier(iArrayAnfang + 17, 2)
-        DateBox19.Text = arrFeier(iArrayAnfang + 18, 0) : HolidayBox19.Text = arrFeier(iArrayAnfang + 18, 1) : NoteBox19.Text = arrFeier(iArrayAnfang + 18, 2)
-        DateBox20.Text = arrFeier(iArrayAnfang + 19, 0) : HolidayBox20.Text = arrFeier(iArrayAnfang + 19, 1) : NoteBox20.Text = arrFeier(iArrayAnfang + 19, 2)
-        DateBox21.Text = arrFeier(iArrayAnfang + 20, 0) : HolidayBox21.Text = arrFeier(iArrayAnfang + 20, 1) : NoteBox21.Text = arrFeier(iArrayAnfang + 20, 2)
-        DateBox22.Text = arrFeier(iArrayAnfang + 21, 0) : HolidayBox22.Text = arrFeier(iArrayAnfang + 21, 1) : NoteBox22.Text = arrFeier(iArrayAnfang + 21, 2)
-        DateBox23.Text = arrFeier(iArrayAnfang + 22, 0) : HolidayBox23.Text = arrFeier(iArrayAnfang + 22, 1) : NoteBox23.Text = arrFeier(iArrayAnfang + 22, 2)
-        DateBox24.Text = arrFeier(iArrayAnfang + 23, 0) : HolidayBox24.Text = arrFeier(iArrayAnfang + 23, 1) : NoteBox24.Text = arrFeier(iArrayAnfang + 23, 2)
-        DateBox25.Text = arrFeier(iArrayAnfang + 24, 0) : HolidayBox25.Text = arrFeier(iArrayAnfang + 24, 1) : NoteBox25.Text = arrFeier(iArrayAnfang + 24, 2)
-        DateBox26.Text = arrFeier(iArrayAnfang + 25, 0) : HolidayBox26.Text = arrFeier(iArrayAnfang + 25, 1) : NoteBox26.Text = arrFeier(iArrayAnfang + 25, 2)
-        DateBox27.Text = arrFeier(iArrayAnfang + 26, 0) : HolidayBox27.Text = arrFeier(iArrayAnfang + 26, 1) : NoteBox27.Text = arrFeier(iArrayAnfang + 26, 2)
-        DateBox28.Text = arrFeier(iArrayAnfang + 27, 0) : HolidayBox28.Text = arrFeier(iArrayAnfang + 27, 1) : NoteBox28.Text = arrFeier(iArrayAnfang + 27, 2)
+        lblD18.Text = arrFeier(iArrayAnfang + 17, 0) : lblF18.Text = arrFeier(iArrayAnfang + 17, 1) : lblA18.Text = arrFeier(iArrayAnfang + 17, 2)
+        lblD19.Text = arrFeier(iArrayAnfang + 18, 0) : lblF19.Text = arrFeier(iArrayAnfang + 18, 1) : lblA19.Text = arrFeier(iArrayAnfang + 18, 2)
+        lblD20.Text = arrFeier(iArrayAnfang + 19, 0) : lblF20.Text = arrFeier(iArrayAnfang + 19, 1) : lblA20.Text = arrFeier(iArrayAnfang + 19, 2)
+        lblD21.Text = arrFeier(iArrayAnfang + 20, 0) : lblF21.Text = arrFeier(iArrayAnfang + 20, 1) : lblA21.Text = arrFeier(iArrayAnfang + 20, 2)
+        lblD22.Text = arrFeier(iArrayAnfang + 21, 0) : lblF22.Text = arrFeier(iArrayAnfang + 21, 1) : lblA22.Text = arrFeier(iArrayAnfang + 21, 2)
+        lblD23.Text = arrFeier(iArrayAnfang + 22, 0) : lblF23.Text = arrFeier(iArrayAnfang + 22, 1) : lblA23.Text = arrFeier(iArrayAnfang + 22, 2)
+        lblD24.Text = arrFeier(iArrayAnfang + 23, 0) : lblF24.Text = arrFeier(iArrayAnfang + 23, 1) : lblA24.Text = arrFeier(iArrayAnfang + 23, 2)
+        lblD25.Text = arrFeier(iArrayAnfang + 24, 0) : lblF25.Text = arrFeier(iArrayAnfang + 24, 1) : lblA25.Text = arrFeier(iArrayAnfang + 24, 2)
+        lblD26.Text = arrFeier(iArrayAnfang + 25, 0) : lblF26.Text = arrFeier(iArrayAnfang + 25, 1) : lblA26.Text = arrFeier(iArrayAnfang + 25, 2)
+        lblD27.Text = arrFeier(iArrayAnfang + 26, 0) : lblF27.Text = arrFeier(iArrayAnfang + 26, 1) : lblA27.Text = arrFeier(iArrayAnfang + 26, 2)
+        lblD28.Text = arrFeier(iArrayAnfang + 27, 0) : lblF28.Text = arrFeier(iArrayAnfang + 27, 1) : lblA28.Text = arrFeier(iArrayAnfang + 27, 2)
 
         ' The exits below do not touch rows past the month's last day. Those rows keep text from
         ' an earlier fill unless AlleFelderLoeschen ran first. February stops after 28 rows, or
         ' after 29 in a leap year.
         If iMonatsNr = 2 And DateTime.IsLeapYear(iJ) = False Then Exit Sub
-        DateBox29.Text = arrFeier(iArrayAnfang + 28, 0) : HolidayBox29.Text = arrFeier(iArrayAnfang + 28, 1) : NoteBox29.Text = arrFeier(iArrayAnfang + 28, 2)
+        lblD29.Text = arrFeier(iArrayAnfang + 28, 0) : lblF29.Text = arrFeier(iArrayAnfang + 28, 1) : lblA29.Text = arrFeier(iArrayAnfang + 28, 2)
 
         ' Only a leap-year February gets here, because a common-year February already left above.
         If iMonatsNr = 2 And DateTime.IsLeapYear(iJ) = True Then Exit Sub
-        DateBox30.Text = arrFeier(iArrayAnfang + 29, 0) : HolidayBox30.Text = arrFeier(iArrayAnfang + 29, 1) : NoteBox30.Text = arrFeier(iArrayAnfang + 29, 2)
+        lblD30.Text = arrFeier(iArrayAnfang + 29, 0) : lblF30.Text = arrFeier(iArrayAnfang + 29, 1) : lblA30.Text = arrFeier(iArrayAnfang + 29, 2)
 
         ' The 30-day months stop after row 30; every other month also fills row 31.
         If iMonatsNr = 4 Or iMonatsNr = 6 Or iMonatsNr = 9 Or iMonatsNr = 11 Then Exit Sub
-        DateBox31.Text = arrFeier(iArrayAnfang + 30, 0) : HolidayBox31.Text = arrFeier(iArrayAnfang + 30, 1) : NoteBox31.Text = arrFeier(iArrayAnfang + 30, 2)
+        lblD31.Text = arrFeier(iArrayAnfang + 30, 0) : lblF31.Text = arrFeier(iArrayAnfang + 30, 1) : lblA31.Text = arrFeier(iArrayAnfang + 30, 2)
 
     End Sub
 

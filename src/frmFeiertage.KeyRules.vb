@@ -237,337 +237,337 @@ Partial Public Class frmFeiertage
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox18 as the marker and DateBox18 as the date it
+	''' Same rules as the day 9 handler, with lblA18 as the marker and lblD18 as the date it
 	''' depends on.
 	''' </summary>
-	Private Sub lblA18_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox18.KeyPress
+	Private Sub lblA18_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA18.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox18.Text = ""
+						lblA18.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox18.Text) = 1 Or DateBox18.Text = "" Then
+				If Len(lblA18.Text) = 1 Or lblD18.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox18.Text = "J"
+							lblA18.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox19 as the marker and DateBox19 as the date.
+	''' Same rules as the day 9 handler, with lblA19 as the marker and lblD19 as the date.
 	''' </summary>
-	Private Sub lblA19_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox19.KeyPress
+	Private Sub lblA19_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA19.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox19.Text = ""
+						lblA19.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox19.Text) = 1 Or DateBox19.Text = "" Then
+				If Len(lblA19.Text) = 1 Or lblD19.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox19.Text = "J"
+							lblA19.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox20 as the marker and DateBox20 as the date.
+	''' Same rules as the day 9 handler, with lblA20 as the marker and lblD20 as the date.
 	''' </summary>
-	Private Sub lblA20_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox20.KeyPress
+	Private Sub lblA20_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA20.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox20.Text = ""
+						lblA20.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox20.Text) = 1 Or DateBox20.Text = "" Then
+				If Len(lblA20.Text) = 1 Or lblD20.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox20.Text = "J"
+							lblA20.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox21 as the marker and DateBox21 as the date.
+	''' Same rules as the day 9 handler, with lblA21 as the marker and lblD21 as the date.
 	''' </summary>
-	Private Sub lblA21_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox21.KeyPress
+	Private Sub lblA21_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA21.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox21.Text = ""
+						lblA21.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox21.Text) = 1 Or DateBox21.Text = "" Then
+				If Len(lblA21.Text) = 1 Or lblD21.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox21.Text = "J"
+							lblA21.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox22 as the marker and DateBox22 as the date.
+	''' Same rules as the day 9 handler, with lblA22 as the marker and lblD22 as the date.
 	''' </summary>
-	Private Sub lblA22_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox22.KeyPress
+	Private Sub lblA22_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA22.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox22.Text = ""
+						lblA22.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox22.Text) = 1 Or DateBox22.Text = "" Then
+				If Len(lblA22.Text) = 1 Or lblD22.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox22.Text = "J"
+							lblA22.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox23 as the marker and DateBox23 as the date.
+	''' Same rules as the day 9 handler, with lblA23 as the marker and lblD23 as the date.
 	''' </summary>
-	Private Sub lblA23_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox23.KeyPress
+	Private Sub lblA23_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA23.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox23.Text = ""
+						lblA23.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox23.Text) = 1 Or DateBox23.Text = "" Then
+				If Len(lblA23.Text) = 1 Or lblD23.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox23.Text = "J"
+							lblA23.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox24 as the marker and DateBox24 as the date.
+	''' Same rules as the day 9 handler, with lblA24 as the marker and lblD24 as the date.
 	''' </summary>
-	Private Sub lblA24_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox24.KeyPress
+	Private Sub lblA24_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA24.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox24.Text = ""
+						lblA24.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox24.Text) = 1 Or DateBox24.Text = "" Then
+				If Len(lblA24.Text) = 1 Or lblD24.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox24.Text = "J"
+							lblA24.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox25 as the marker and DateBox25 as the date.
+	''' Same rules as the day 9 handler, with lblA25 as the marker and lblD25 as the date.
 	''' </summary>
-	Private Sub lblA25_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox25.KeyPress
+	Private Sub lblA25_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA25.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox25.Text = ""
+						lblA25.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox25.Text) = 1 Or DateBox25.Text = "" Then
+				If Len(lblA25.Text) = 1 Or lblD25.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox25.Text = "J"
+							lblA25.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox26 as the marker and DateBox26 as the date.
+	''' Same rules as the day 9 handler, with lblA26 as the marker and lblD26 as the date.
 	''' </summary>
-	Private Sub lblA26_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox26.KeyPress
+	Private Sub lblA26_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA26.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox26.Text = ""
+						lblA26.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox26.Text) = 1 Or DateBox26.Text = "" Then
+				If Len(lblA26.Text) = 1 Or lblD26.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox26.Text = "J"
+							lblA26.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox27 as the marker and DateBox27 as the date.
+	''' Same rules as the day 9 handler, with lblA27 as the marker and lblD27 as the date.
 	''' </summary>
-	Private Sub lblA27_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox27.KeyPress
+	Private Sub lblA27_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA27.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox27.Text = ""
+						lblA27.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox27.Text) = 1 Or DateBox27.Text = "" Then
+				If Len(lblA27.Text) = 1 Or lblD27.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox27.Text = "J"
+							lblA27.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox28 as the marker and DateBox28 as the date.
+	''' Same rules as the day 9 handler, with lblA28 as the marker and lblD28 as the date.
 	''' </summary>
-	Private Sub lblA28_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox28.KeyPress
+	Private Sub lblA28_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA28.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox28.Text = ""
+						lblA28.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox28.Text) = 1 Or DateBox28.Text = "" Then
+				If Len(lblA28.Text) = 1 Or lblD28.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox28.Text = "J"
+							lblA28.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox29 as the marker and DateBox29 as the date.
+	''' Same rules as the day 9 handler, with lblA29 as the marker and lblD29 as the date.
 	''' </summary>
-	Private Sub lblA29_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox29.KeyPress
+	Private Sub lblA29_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA29.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox29.Text = ""
+						lblA29.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox29.Text) = 1 Or DateBox29.Text = "" Then
+				If Len(lblA29.Text) = 1 Or lblD29.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox29.Text = "J"
+							lblA29.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox30 as the marker and DateBox30 as the date.
+	''' Same rules as the day 9 handler, with lblA30 as the marker and lblD30 as the date.
 	''' </summary>
-	Private Sub lblA30_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox30.KeyPress
+	Private Sub lblA30_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA30.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox30.Text = ""
+						lblA30.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox30.Text) = 1 Or DateBox30.Text = "" Then
+				If Len(lblA30.Text) = 1 Or lblD30.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox30.Text = "J"
+							lblA30.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
 		End Select
 	End Sub
 	''' <summary>
-	''' Same rules as the day 9 handler, with NoteBox31 as the marker and DateBox31 as the date.
+	''' Same rules as the day 9 handler, with lblA31 as the marker and lblD31 as the date.
 	''' </summary>
-	Private Sub lblA31_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles NoteBox31.KeyPress
+	Private Sub lblA31_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblA31.KeyPress
 		bolChangedF = True
 		Select Case Asc(eventArgs.KeyChar)
 			Case System.Windows.Forms.Keys.Back
 			Case Else
 				Select Case eventArgs.KeyChar
 					Case " "
-						NoteBox31.Text = ""
+						lblA31.Text = ""
 						eventArgs.KeyChar = Chr(0)
 				End Select
-				If Len(NoteBox31.Text) = 1 Or DateBox31.Text = "" Then
+				If Len(lblA31.Text) = 1 Or lblD31.Text = "" Then
 					eventArgs.KeyChar = Chr(0)
 				Else
 					Select Case Asc(eventArgs.KeyChar)
 						Case System.Windows.Forms.Keys.Enter, Asc("j")
-							NoteBox31.Text = "J"
+							lblA31.Text = "J"
 							eventArgs.KeyChar = Chr(0)
 					End Select
 				End If
@@ -750,7 +750,7 @@ Partial Public Class frmFeiertage
 	''' <summary>
 	''' Same pipe-to-slash rule as lblF1.
 	''' </summary>
-	Private Sub lblF18_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles HolidayBox18.KeyPress
+	Private Sub lblF18_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblF18.KeyPress
 		bolChangedF = True
 		Select Case eventArgs.KeyChar
 			Case "|"
@@ -760,7 +760,7 @@ Partial Public Class frmFeiertage
 	''' <summary>
 	''' Same pipe-to-slash rule as lblF1.
 	''' </summary>
-	Private Sub lblF19_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles HolidayBox19.KeyPress
+	Private Sub lblF19_KeyPress(ByVal eventSender As Object, ByVal eventArgs As system.Windows.Forms.KeyPressEventArgs) Handles lblF19.KeyPress
 		bolChangedF = True
 		Select Case eventArgs.KeyChar
 			Case "|"

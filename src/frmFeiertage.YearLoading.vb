@@ -121,53 +121,53 @@ Partial Public Class frmFeiertage
 		arrFeier(X + 16, 0) = lblD17.Text
 		arrFeier(X + 16, 1) = lblF17.Text
 		arrFeier(X + 16, 2) = lblA17.Text
-		arrFeier(X + 17, 0) = DateBox18.Text
-		arrFeier(X + 17, 1) = HolidayBox18.Text
-		arrFeier(X + 17, 2) = NoteBox18.Text
-		arrFeier(X + 18, 0) = DateBox19.Text
-		arrFeier(X + 18, 1) = HolidayBox19.Text
-		arrFeier(X + 18, 2) = NoteBox19.Text
-		arrFeier(X + 19, 0) = DateBox20.Text
-		arrFeier(X + 19, 1) = HolidayBox20.Text
-		arrFeier(X + 19, 2) = NoteBox20.Text
-		arrFeier(X + 20, 0) = DateBox21.Text
-		arrFeier(X + 20, 1) = HolidayBox21.Text
-		arrFeier(X + 20, 2) = NoteBox21.Text
-		arrFeier(X + 21, 0) = DateBox22.Text
-		arrFeier(X + 21, 1) = HolidayBox22.Text
-		arrFeier(X + 21, 2) = NoteBox22.Text
-		arrFeier(X + 22, 0) = DateBox23.Text
-		arrFeier(X + 22, 1) = HolidayBox23.Text
-		arrFeier(X + 22, 2) = NoteBox23.Text
-		arrFeier(X + 23, 0) = DateBox24.Text
-		arrFeier(X + 23, 1) = HolidayBox24.Text
-		arrFeier(X + 23, 2) = NoteBox24.Text
-		arrFeier(X + 24, 0) = DateBox25.Text
-		arrFeier(X + 24, 1) = HolidayBox25.Text
-		arrFeier(X + 24, 2) = NoteBox25.Text
-		arrFeier(X + 25, 0) = DateBox26.Text
-		arrFeier(X + 25, 1) = HolidayBox26.Text
-		arrFeier(X + 25, 2) = NoteBox26.Text
-		arrFeier(X + 26, 0) = DateBox27.Text
-		arrFeier(X + 26, 1) = HolidayBox27.Text
-		arrFeier(X + 26, 2) = NoteBox27.Text
-		arrFeier(X + 27, 0) = DateBox28.Text
-		arrFeier(X + 27, 1) = HolidayBox28.Text
-		arrFeier(X + 27, 2) = NoteBox28.Text
+		arrFeier(X + 17, 0) = lblD18.Text
+		arrFeier(X + 17, 1) = lblF18.Text
+		arrFeier(X + 17, 2) = lblA18.Text
+		arrFeier(X + 18, 0) = lblD19.Text
+		arrFeier(X + 18, 1) = lblF19.Text
+		arrFeier(X + 18, 2) = lblA19.Text
+		arrFeier(X + 19, 0) = lblD20.Text
+		arrFeier(X + 19, 1) = lblF20.Text
+		arrFeier(X + 19, 2) = lblA20.Text
+		arrFeier(X + 20, 0) = lblD21.Text
+		arrFeier(X + 20, 1) = lblF21.Text
+		arrFeier(X + 20, 2) = lblA21.Text
+		arrFeier(X + 21, 0) = lblD22.Text
+		arrFeier(X + 21, 1) = lblF22.Text
+		arrFeier(X + 21, 2) = lblA22.Text
+		arrFeier(X + 22, 0) = lblD23.Text
+		arrFeier(X + 22, 1) = lblF23.Text
+		arrFeier(X + 22, 2) = lblA23.Text
+		arrFeier(X + 23, 0) = lblD24.Text
+		arrFeier(X + 23, 1) = lblF24.Text
+		arrFeier(X + 23, 2) = lblA24.Text
+		arrFeier(X + 24, 0) = lblD25.Text
+		arrFeier(X + 24, 1) = lblF25.Text
+		arrFeier(X + 24, 2) = lblA25.Text
+		arrFeier(X + 25, 0) = lblD26.Text
+		arrFeier(X + 25, 1) = lblF26.Text
+		arrFeier(X + 25, 2) = lblA26.Text
+		arrFeier(X + 26, 0) = lblD27.Text
+		arrFeier(X + 26, 1) = lblF27.Text
+		arrFeier(X + 26, 2) = lblA27.Text
+		arrFeier(X + 27, 0) = lblD28.Text
+		arrFeier(X + 27, 1) = lblF28.Text
+		arrFeier(X + 27, 2) = lblA28.Text
 		' Stops after 28 rows in a common-year February, after 29 in a leap February, and after 30
 		' in April, June, September and November; the later boxes are not copied.
 		If iMonatNr = 2 And Not System.DateTime.IsLeapYear(iJahr) Then Exit Sub
-		arrFeier(X + 28, 0) = DateBox29.Text
-		arrFeier(X + 28, 1) = HolidayBox29.Text
-		arrFeier(X + 28, 2) = NoteBox29.Text
+		arrFeier(X + 28, 0) = lblD29.Text
+		arrFeier(X + 28, 1) = lblF29.Text
+		arrFeier(X + 28, 2) = lblA29.Text
 		If iMonatNr = 2 And System.DateTime.IsLeapYear(iJahr) Then Exit Sub
-		arrFeier(X + 29, 0) = DateBox30.Text
-		arrFeier(X + 29, 1) = HolidayBox30.Text
-		arrFeier(X + 29, 2) = NoteBox30.Text
+		arrFeier(X + 29, 0) = lblD30.Text
+		arrFeier(X + 29, 1) = lblF30.Text
+		arrFeier(X + 29, 2) = lblA30.Text
 		If iMonatNr = 4 Or iMonatNr = 6 Or iMonatNr = 9 Or iMonatNr = 11 Then Exit Sub
-		arrFeier(X + 30, 0) = DateBox31.Text
-		arrFeier(X + 30, 1) = HolidayBox31.Text
-		arrFeier(X + 30, 2) = NoteBox31.Text
+		arrFeier(X + 30, 0) = lblD31.Text
+		arrFeier(X + 30, 1) = lblF31.Text
+		arrFeier(X + 30, 2) = lblA31.Text
 		arrFeier(0, 0) = cbLand.Text
 	End Sub
 	
@@ -267,7 +267,7 @@ L0:
 	''' <summary>
 	''' Same loading as cbLand_TextChanged, started by the year box.
 	''' </summary>
-	Private Sub txtJahr_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YearTextBox.TextChanged
+	Private Sub YearTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YearTextBox.TextChanged
 		Dim mySR As System.IO.StreamReader = Nothing
 		On Error GoTo L0
 		' The text is compared as a number with iJahr. An empty box fails that conversion and
@@ -353,7 +353,7 @@ L0:
 	''' Backspace always passes. Once four characters are present every other key is dropped; before
 	''' that only digits get through. Setting KeyChar to ChrW(0) drops the key.
 	''' </summary>
-	Private Sub txtJahr_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles YearTextBox.KeyPress
+	Private Sub YearTextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles YearTextBox.KeyPress
 		'Lässt nur Zahlen für eine Jahresangabe in das anzgezeigte Textfeld zu.
 		If Asc(e.KeyChar) = 8 Then
 			Exit Sub
