@@ -65,18 +65,18 @@ Partial Class Form1
     Friend WithEvents PreviousMonthLabel As System.Windows.Forms.Label
     Friend WithEvents Label57 As Label
     Friend WithEvents Label62 As Label
-    Friend WithEvents SelectionInfoLabel As Label
+    Friend WithEvents lblA As Label
     Friend WithEvents CbLand As ComboBox
     Friend WithEvents ToolTip As ToolTip
-    Friend WithEvents StatusLabel As Label
+    Friend WithEvents WeekendLabel As Label
     Friend WithEvents YearBackLabel As Label
     Friend WithEvents YearForwardLabel As Label
     Friend WithEvents YearBackLabelTwo As Label
     Friend WithEvents YearForwardLabelTwo As Label
     Friend WithEvents Label3 As Label
     Friend WithEvents Label4 As Label
-    Friend WithEvents MonthBackLabel As Label
-    Friend WithEvents MonthForwardLabel As Label
+    Friend WithEvents PreviousMonthLabelTwo As Label
+    Friend WithEvents NextMonthLabelTwo As Label
     Friend WithEvents LblJahr1 As Label
     Friend WithEvents LblMonat1 As Label
     Friend WithEvents Label9 As Label
@@ -230,9 +230,9 @@ Partial Class Form1
         Me.DayCell402 = New System.Windows.Forms.Label()
         Me.DayCell412 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.MonthBackLabel = New System.Windows.Forms.Label()
+        Me.PreviousMonthLabelTwo = New System.Windows.Forms.Label()
         Me.LblMonat1 = New System.Windows.Forms.Label()
-        Me.MonthForwardLabel = New System.Windows.Forms.Label()
+        Me.NextMonthLabelTwo = New System.Windows.Forms.Label()
         Me.YearBackLabelTwo = New System.Windows.Forms.Label()
         Me.LblJahr1 = New System.Windows.Forms.Label()
         Me.YearForwardLabelTwo = New System.Windows.Forms.Label()
@@ -303,13 +303,13 @@ Partial Class Form1
         Me.Label81 = New System.Windows.Forms.Label()
         Me.Label80 = New System.Windows.Forms.Label()
         Me.CbLand = New System.Windows.Forms.ComboBox()
-        Me.StatusLabel = New System.Windows.Forms.Label()
+        Me.WeekendLabel = New System.Windows.Forms.Label()
         Me.Label57 = New System.Windows.Forms.Label()
         Me.Label62 = New System.Windows.Forms.Label()
         Me.ShowDetailsCheckBox = New System.Windows.Forms.CheckBox()
         Me.BtHelp = New System.Windows.Forms.Button()
         Me.LblDL6 = New System.Windows.Forms.Label()
-        Me.SelectionInfoLabel = New System.Windows.Forms.Label()
+        Me.lblA = New System.Windows.Forms.Label()
         Me.lblA1 = New System.Windows.Forms.Label()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
@@ -1030,16 +1030,16 @@ Partial Class Form1
         Me.Label4.TabIndex = 68
         Me.Label4.Text = "Enddatum"
         '
-        'MonthBackLabel
+        'PreviousMonthLabelTwo
         '
-        Me.MonthBackLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.MonthBackLabel.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MonthBackLabel.Location = New System.Drawing.Point(340, 56)
-        Me.MonthBackLabel.Name = "MonthBackLabel"
-        Me.MonthBackLabel.Size = New System.Drawing.Size(20, 20)
-        Me.MonthBackLabel.TabIndex = 69
-        Me.MonthBackLabel.Text = "<"
-        Me.MonthBackLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.PreviousMonthLabelTwo.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PreviousMonthLabelTwo.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PreviousMonthLabelTwo.Location = New System.Drawing.Point(340, 56)
+        Me.PreviousMonthLabelTwo.Name = "PreviousMonthLabelTwo"
+        Me.PreviousMonthLabelTwo.Size = New System.Drawing.Size(20, 20)
+        Me.PreviousMonthLabelTwo.TabIndex = 69
+        Me.PreviousMonthLabelTwo.Text = "<"
+        Me.PreviousMonthLabelTwo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'LblMonat1
         '
@@ -1050,16 +1050,16 @@ Partial Class Form1
         Me.LblMonat1.TabIndex = 70
         Me.LblMonat1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'MonthForwardLabel
+        'NextMonthLabelTwo
         '
-        Me.MonthForwardLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.MonthForwardLabel.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MonthForwardLabel.Location = New System.Drawing.Point(456, 56)
-        Me.MonthForwardLabel.Name = "MonthForwardLabel"
-        Me.MonthForwardLabel.Size = New System.Drawing.Size(20, 20)
-        Me.MonthForwardLabel.TabIndex = 71
-        Me.MonthForwardLabel.Text = ">"
-        Me.MonthForwardLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.NextMonthLabelTwo.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.NextMonthLabelTwo.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NextMonthLabelTwo.Location = New System.Drawing.Point(456, 56)
+        Me.NextMonthLabelTwo.Name = "NextMonthLabelTwo"
+        Me.NextMonthLabelTwo.Size = New System.Drawing.Size(20, 20)
+        Me.NextMonthLabelTwo.TabIndex = 71
+        Me.NextMonthLabelTwo.Text = ">"
+        Me.NextMonthLabelTwo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'YearBackLabelTwo
         '
@@ -1777,16 +1777,16 @@ Partial Class Form1
         Me.CbLand.TabIndex = 141
         Me.CbLand.Text = "D-SH  Schleswig-Holstein"
         '
-        'StatusLabel
+        'WeekendLabel
         '
-        Me.StatusLabel.BackColor = System.Drawing.Color.Blue
-        Me.StatusLabel.ForeColor = System.Drawing.Color.White
-        Me.StatusLabel.Location = New System.Drawing.Point(12, 340)
-        Me.StatusLabel.Name = "StatusLabel"
-        Me.StatusLabel.Size = New System.Drawing.Size(90, 20)
-        Me.StatusLabel.TabIndex = 142
-        Me.StatusLabel.Text = "Wochenende"
-        Me.StatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.WeekendLabel.BackColor = System.Drawing.Color.Blue
+        Me.WeekendLabel.ForeColor = System.Drawing.Color.White
+        Me.WeekendLabel.Location = New System.Drawing.Point(12, 340)
+        Me.WeekendLabel.Name = "WeekendLabel"
+        Me.WeekendLabel.Size = New System.Drawing.Size(90, 20)
+        Me.WeekendLabel.TabIndex = 142
+        Me.WeekendLabel.Text = "Wochenende"
+        Me.WeekendLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label57
         '
@@ -1832,13 +1832,13 @@ Partial Class Form1
         Me.LblDL6.TabIndex = 147
         Me.LblDL6.Text = "Details zeigt die Schaltflächen für Sprünge um 10 und 100 Jahre."
         '
-        'SelectionInfoLabel
+        'lblA
         '
-        Me.SelectionInfoLabel.Location = New System.Drawing.Point(380, 340)
-        Me.SelectionInfoLabel.Name = "SelectionInfoLabel"
-        Me.SelectionInfoLabel.Size = New System.Drawing.Size(20, 20)
-        Me.SelectionInfoLabel.TabIndex = 148
-        Me.SelectionInfoLabel.Visible = False
+        Me.lblA.Location = New System.Drawing.Point(380, 340)
+        Me.lblA.Name = "lblA"
+        Me.lblA.Size = New System.Drawing.Size(20, 20)
+        Me.lblA.TabIndex = 148
+        Me.lblA.Visible = False
         '
         'lblA1
         '
@@ -1935,9 +1935,9 @@ Partial Class Form1
         Me.Controls.Add(Me.DayCell402)
         Me.Controls.Add(Me.DayCell412)
         Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.MonthBackLabel)
+        Me.Controls.Add(Me.PreviousMonthLabelTwo)
         Me.Controls.Add(Me.LblMonat1)
-        Me.Controls.Add(Me.MonthForwardLabel)
+        Me.Controls.Add(Me.NextMonthLabelTwo)
         Me.Controls.Add(Me.YearBackLabelTwo)
         Me.Controls.Add(Me.LblJahr1)
         Me.Controls.Add(Me.YearForwardLabelTwo)
@@ -2008,13 +2008,13 @@ Partial Class Form1
         Me.Controls.Add(Me.Label81)
         Me.Controls.Add(Me.Label80)
         Me.Controls.Add(Me.CbLand)
-        Me.Controls.Add(Me.StatusLabel)
+        Me.Controls.Add(Me.WeekendLabel)
         Me.Controls.Add(Me.Label57)
         Me.Controls.Add(Me.Label62)
         Me.Controls.Add(Me.ShowDetailsCheckBox)
         Me.Controls.Add(Me.BtHelp)
         Me.Controls.Add(Me.LblDL6)
-        Me.Controls.Add(Me.SelectionInfoLabel)
+        Me.Controls.Add(Me.lblA)
         Me.Controls.Add(Me.lblA1)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.PictureBox2)

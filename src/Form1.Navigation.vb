@@ -22,7 +22,7 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Default state until the user picks one. Later handlers replace sLand with CbLand.Text.
         sLand = "D-SH  Schleswig-Holstein"
-        colS = StatusLabel.BackColor  'Hintergrundfarbe speichern
+        colS = WeekendLabel.BackColor  'Hintergrundfarbe speichern
         sMonat = N2Monat(Now.Month)        'Nummer des akt. Monats ermitteln und zu Monatsnamen wandeln
         iMonat = Now.Month
         LblMonat.Text = sMonat  'Monatsbezeichnung ins Label eintragen
@@ -122,7 +122,7 @@ L0:
     ''' Shows or hides the decade and century buttons of both calendars together. LblDL6 is visible
     ''' exactly when those buttons are hidden.
     ''' </summary>
-    Private Sub CB1_CheckedChanged(sender As Object, e As EventArgs) Handles ShowDetailsCheckBox.CheckedChanged
+    Private Sub ShowDetailsCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles ShowDetailsCheckBox.CheckedChanged
         If Not ShowDetailsCheckBox.Checked Then
             Bt10Jz.Visible = False
             Bt100Jz.Visible = False
@@ -148,7 +148,7 @@ L0:
     ''' <summary>
     ''' One year back on the first calendar. The month stays, and the year is held at 1583 or later.
     ''' </summary>
-    Private Sub BtJZ_Click(sender As Object, e As EventArgs) Handles YearBackLabel.Click
+    Private Sub YearBackLabel_Click(sender As Object, e As EventArgs) Handles YearBackLabel.Click
         WorkdayCountLabel.Text = ""
         iMonat = 0
         AlleTageLightGray()
@@ -181,7 +181,7 @@ L0:
     ''' <summary>
     ''' One year forward on the first calendar. The month stays.
     ''' </summary>
-    Private Sub BtJV_Click(sender As Object, e As EventArgs) Handles YearForwardLabel.Click
+    Private Sub YearForwardLabel_Click(sender As Object, e As EventArgs) Handles YearForwardLabel.Click
         WorkdayCountLabel.Text = ""
         iMonat = 0
         AlleTageLightGray()
@@ -325,7 +325,7 @@ L0:
     ''' <summary>
     ''' One month back on the first calendar. From Januar it wraps to Dezember of the previous year.
     ''' </summary>
-    Private Sub BtMZ_Click(sender As Object, e As EventArgs) Handles PreviousMonthLabel.Click
+    Private Sub PreviousMonthLabel_Click(sender As Object, e As EventArgs) Handles PreviousMonthLabel.Click
         WorkdayCountLabel.Text = ""
         iMonat = 0
         AlleTageLightGray()
@@ -373,7 +373,7 @@ L0:
     ''' <summary>
     ''' One month forward on the first calendar. From Dezember it wraps to Januar of the next year.
     ''' </summary>
-    Private Sub BtMV_Click(sender As Object, e As EventArgs) Handles NextMonthLabel.Click
+    Private Sub NextMonthLabel_Click(sender As Object, e As EventArgs) Handles NextMonthLabel.Click
         WorkdayCountLabel.Text = ""
         iMonat = 0
         AlleTageLightGray()
@@ -408,10 +408,10 @@ L0:
         End If
     End Sub
     ''' <summary>
-    ''' Same steps as BtJZ_Click but for the second calendar. It uses iMonat1, iJahr1, the labels
+    ''' Same steps as YearBackLabel_Click but for the second calendar. It uses iMonat1, iJahr1, the labels
     ''' ending in 1 and _anchorIndexSecond, and leaves the first grid untouched.
     ''' </summary>
-    Private Sub BtJZ1_Click(sender As Object, e As EventArgs) Handles YearBackLabelTwo.Click
+    Private Sub YearBackLabelTwo_Click(sender As Object, e As EventArgs) Handles YearBackLabelTwo.Click
         WorkdayCountLabel.Text = ""
         iMonat1 = 0
         AlleTageLightGray1()
@@ -442,7 +442,7 @@ L0:
     ''' <summary>
     ''' One year forward on the second calendar.
     ''' </summary>
-    Private Sub BtJV1_Click(sender As Object, e As EventArgs) Handles YearForwardLabelTwo.Click
+    Private Sub YearForwardLabelTwo_Click(sender As Object, e As EventArgs) Handles YearForwardLabelTwo.Click
         WorkdayCountLabel.Text = ""
         iMonat1 = 0
         AlleTageLightGray1()
@@ -495,7 +495,7 @@ L0:
     ''' <summary>
     ''' 10 years back on the second calendar, held at 1583 or later.
     ''' </summary>
-    Private Sub B10Jz1_Click(sender As Object, e As EventArgs) Handles Bt10Jz1.Click
+    Private Sub Bt10Jz1_Click(sender As Object, e As EventArgs) Handles Bt10Jz1.Click
         WorkdayCountLabel.Text = ""
         iMonat1 = 0
         AlleTageLightGray1()
@@ -573,7 +573,7 @@ L0:
     ''' One month back on the second calendar. From Januar it wraps to Dezember of the previous
     ''' year, with the same floor of 1583 as the first calendar.
     ''' </summary>
-    Private Sub BtMZ1_Click(sender As Object, e As EventArgs) Handles MonthBackLabel.Click
+    Private Sub PreviousMonthLabelTwo_Click(sender As Object, e As EventArgs) Handles PreviousMonthLabelTwo.Click
         WorkdayCountLabel.Text = ""
         iMonat1 = 0
         AlleTageLightGray1()
@@ -615,7 +615,7 @@ L0:
     ''' <summary>
     ''' One month forward on the second calendar. From Dezember it wraps to Januar of the next year.
     ''' </summary>
-    Private Sub BtMV1_Click(sender As Object, e As EventArgs) Handles MonthForwardLabel.Click
+    Private Sub NextMonthLabelTwo_Click(sender As Object, e As EventArgs) Handles NextMonthLabelTwo.Click
         WorkdayCountLabel.Text = ""
         iMonat1 = 0
         AlleTageLightGray1()

@@ -18,7 +18,7 @@ Partial Public Class Form1
         ' numbers below are computed from that old DayCell62 text.
         If firstWeekday = 0 Then firstWeekday = 7
         ' The label shows the weekday number after 0 has been turned into 7.
-        SelectionInfoLabel.Text = CStr(firstWeekday)
+        lblA.Text = CStr(firstWeekday)
         ' A case sets ForeColor only on some cells. Cells before day 1 and after the month's last
         ' day get colG. Columns 5 and 6 of rows one to five get colS while they hold a day of the
         ' month. Days 29 to 31 in other columns get colN. Any cell not assigned in the chosen case

@@ -44,7 +44,7 @@ Public Class Form1Tests
         Assert.Equal({"30", "1", "2", "3", "4", "5", "6"}, z.Take(7).Select(Function(l) l.Text).ToArray())
         Assert.Equal(Color.Gray, z(0).ForeColor)
         Assert.Equal({"49", "50", "51", "52", "53", "1"}, {f.WeekNumber1, f.WeekNumber2, f.WeekNumber3, f.WeekNumber4, f.WeekNumber5, f.WeekNumber6}.Select(Function(l) l.Text).ToArray())
-        Assert.Equal(f.StatusLabel.BackColor, Tag(f, False, 5).ForeColor)
+        Assert.Equal(f.WeekendLabel.BackColor, Tag(f, False, 5).ForeColor)
         Assert.Equal(Color.Red, Tag(f, False, 25).ForeColor)
         Assert.Equal("Weihnachtstag", f.ToolTip.GetToolTip(Tag(f, False, 25)))
         Assert.Equal(Color.Red, Tag(f, False, 26).ForeColor)
@@ -81,11 +81,11 @@ Public Class Form1Tests
     <Fact>
     Public Sub RightNavigationMovesOnlyTheRightCalendar()
         Gehe(f, True, 1, 2027)
-        Klick(f.MonthBackLabel)
+        Klick(f.PreviousMonthLabelTwo)
         Assert.Equal({"Dezember", "2026"}, {f.LblMonat1.Text, f.LblJahr1.Text})
         Assert.Equal("49", f.WeekLabelOne.Text)
-        Klick(f.MonthForwardLabel)
-        Klick(f.MonthForwardLabel)
+        Klick(f.NextMonthLabelTwo)
+        Klick(f.NextMonthLabelTwo)
         Assert.Equal({"Februar", "2027"}, {f.LblMonat1.Text, f.LblJahr1.Text})
         Klick(f.YearForwardLabelTwo)
         Klick(f.Bt10Jv1)
@@ -96,7 +96,7 @@ Public Class Form1Tests
         For i = 1 To 6 : Klick(f.Bt100Jz1) : Next
         Assert.Equal("1583", f.LblJahr1.Text)
         Gehe(f, True, 1, 1583)
-        Klick(f.MonthBackLabel)
+        Klick(f.PreviousMonthLabelTwo)
         Assert.Equal({"Januar", "1583"}, {f.LblMonat1.Text, f.LblJahr1.Text})
         Assert.Equal({N2Monat(Now.Month), CStr(Now.Year)}, {f.LblMonat.Text, f.LblJahr.Text})
     End Sub
@@ -129,7 +129,7 @@ Public Class Form1Tests
         Assert.False(Zellen(f, True).Any(Function(l) l.BackColor = Color.Gray))
         ' The two days may lie in different months and years.
         Klick(Tag(f, False, 31))
-        Klick(f.MonthForwardLabel)
+        Klick(f.NextMonthLabelTwo)
         Klick(Tag(f, True, 8))
         Assert.Equal({"9", "6"}, {f.CalendarDaysLabel.Text, f.WorkdayCountLabel.Text})
     End Sub

@@ -54,7 +54,7 @@ Friend Module Helfer
     Public Sub Gehe(ByVal f As Form1, ByVal bRechts As Boolean, ByVal iMonat As Integer, ByVal iJahr As Integer)
         Dim lblJ As Label = If(bRechts, f.LblJahr1, f.LblJahr)
         Dim lblM As Label = If(bRechts, f.LblMonat1, f.LblMonat)
-        Do While lblM.Text <> N2Monat(iMonat) : Klick(If(bRechts, f.MonthForwardLabel, f.NextMonthLabel)) : Loop
+        Do While lblM.Text <> N2Monat(iMonat) : Klick(If(bRechts, f.NextMonthLabelTwo, f.NextMonthLabel)) : Loop
         Do While CInt(lblJ.Text) < iJahr : Klick(If(bRechts, f.YearForwardLabelTwo, f.YearForwardLabel)) : Loop
         Do While CInt(lblJ.Text) > iJahr : Klick(If(bRechts, f.YearBackLabelTwo, f.YearBackLabel)) : Loop
     End Sub
