@@ -53,8 +53,6 @@ Partial Public Class Form1
         d = Microsoft.VisualBasic.Day(datStart)
 
         Dim Feiertag As Integer
-        Dim DayWeek As Integer
-        Dim DayWeek1 As Integer
 
         Me.WorkdayCountLabel.Text = ""
 
@@ -62,8 +60,6 @@ Partial Public Class Form1
 
             ' DateSerial carries a day past month end into the next month.
             Feiertag = ModMain.Feiertag(DateSerial(y, m, d + RowIndex))
-            DayWeek = DateSerial(y, m, d + RowIndex).DayOfWeek
-            DayWeek1 = DateSerial(y, m, d + RowIndex).DayOfWeek
 
 
             ' A Feiertag result of 0 leaves the day out.

@@ -71,8 +71,6 @@ EH:     FeiertagsNameAusArray = ""
     End Function
 
     Public Function TagNrToDatum(ByVal iTag As Integer, ByVal iJahr As Integer, ByVal iMonat As Integer) As Date
-        Dim b As Boolean = Date.IsLeapYear(iJahr)
-        If b Then Return DateSerial(iJahr, iMonat, 1 + iTag - 1)
         Return DateSerial(iJahr, iMonat, 1 + iTag - 1)
     End Function
 
